@@ -1,0 +1,2 @@
+Partial Class CustomersDataSet1
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmGraphicsExamples
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtStringsType As System.Windows.Forms.TextBox
+    Friend WithEvents btnStringsType As System.Windows.Forms.Button
+    Friend WithEvents btnStringsSize As System.Windows.Forms.Button
+    Friend WithEvents lstStringsSize As System.Windows.Forms.ListBox
+    Friend WithEvents lstStringsFonts As System.Windows.Forms.ListBox
+    Friend WithEvents btnStringsFont As System.Windows.Forms.Button
+    Friend WithEvents btnStringsColor As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents btnShapesOval As System.Windows.Forms.Button
+    Friend WithEvents btnShapesSquare As System.Windows.Forms.Button
+    Friend WithEvents btnShapesPolygon As System.Windows.Forms.Button
+    Friend WithEvents btnShapesPie As System.Windows.Forms.Button
+    Friend WithEvents btnShapesCircle As System.Windows.Forms.Button
+    Friend WithEvents btnShapesRectangle As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents btnShapesExit As System.Windows.Forms.Button
+    Friend WithEvents rtbShapesOut As System.Windows.Forms.RichTextBox
+    Friend WithEvents btnShapesPatterns As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents btnPicturesExit As System.Windows.Forms.Button
+    Friend WithEvents rtbPicturesOut As System.Windows.Forms.RichTextBox
+    Friend WithEvents btnPicturesDraw As System.Windows.Forms.Button
+    Friend WithEvents btnPicturesStretch As System.Windows.Forms.Button
+    Friend WithEvents btnPicturesAnimated As System.Windows.Forms.Button
+    Friend WithEvents tmrAnimatedGraphics As System.Windows.Forms.Timer
+    Friend WithEvents btnFillsExit As System.Windows.Forms.Button
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents grpFillsShape As System.Windows.Forms.GroupBox
+    Friend WithEvents radFillsOval As System.Windows.Forms.RadioButton
+    Friend WithEvents radFillsCircle As System.Windows.Forms.RadioButton
+    Friend WithEvents radFillsSquare As System.Windows.Forms.RadioButton
+    Friend WithEvents radFillsRectangle As System.Windows.Forms.RadioButton
+    Friend WithEvents btnFillsClear As System.Windows.Forms.Button
+    Friend WithEvents tabOutlines As System.Windows.Forms.TabPage
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents btnOutlinesExit As System.Windows.Forms.Button
+    Friend WithEvents rtbOutlinesOut As System.Windows.Forms.RichTextBox
+    Friend WithEvents btnOutlinesRectangle As System.Windows.Forms.Button
+    Friend WithEvents btnOutlinesSquare As System.Windows.Forms.Button
+    Friend WithEvents btnOutlinesArc As System.Windows.Forms.Button
+    Friend WithEvents btnOutlinesPie As System.Windows.Forms.Button
+    Friend WithEvents btnOutlinesStar As System.Windows.Forms.Button
+    Friend WithEvents tabPaint As System.Windows.Forms.TabPage
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents btnPaintColor As System.Windows.Forms.Button
+    Friend WithEvents nudPaintWidth As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,76 @@
+Imports System.Reflection
+Imports Xunit
+
+' The forms share one screen and one message queue.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the parts' real forms: raises a control's events as Windows Forms does, answers the
+''' dialogs that a click opens, and reads what a form shows on the screen.
+''' </summary>
+Module FormDriver
+
+    ''' <summary>Raises the named event of the control through its protected On... method.</summary>
+    Sub Raise(ctl As Control, eventName As String, e As EventArgs)
+        ctl.GetType().GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public,
+                                Nothing, {e.GetType()}, Nothing).Invoke(ctl, {e})
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action while a timer answers each dialog that it opens, one answer a dialog: a
+    ''' dialog with a text box gets the answer typed and OK; another gets the button whose text is
+    ''' the answer, or its first button for "". Returns what each dialog showed, as "title|text".
+    ''' </summary>
+    Function Answering(action As Action, ParamArray answers() As String) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If known.Contains(dialog) OrElse Not dialog.Visible Then Continue For
+                    known.Add(dialog)
+                    Dim answer As String = If(shown.Count < answers.Length, answers(shown.Count), Nothing)
+                    Dim controls As List(Of Control) = AllControls(dialog)
+                    Dim field As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                    Dim text As String = If(field IsNot Nothing, CStr(field.GetValue(dialog)),
+                                            String.Join("|", controls.OfType(Of Label).Select(Function(l) l.Text)))
+                    shown.Add(dialog.Text & "|" & text)
+                    If answer Is Nothing Then dialog.Close() : Continue For
+                    Dim box As TextBox = controls.OfType(Of TextBox).FirstOrDefault()
+                    If box IsNot Nothing Then box.Text = answer : answer = "OK"
+                    Dim buttons As List(Of Button) = controls.OfType(Of Button).ToList()
+                    Dim target As Button = If(answer = "", buttons.First(), buttons.First(Function(b) b.Text.Replace("&", "") = answer))
+                    target.PerformClick()
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return shown
+    End Function
+
+    Function AllControls(parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each child As Control In parent.Controls
+            found.Add(child)
+            found.AddRange(AllControls(child))
+        Next
+        Return found
+    End Function
+
+    ''' <summary>The colour on the screen at the point (x, y) of the control's client area.</summary>
+    Function ScreenColor(ctl As Control, x As Integer, y As Integer) As Color
+        Application.DoEvents()
+        Using bmp As New Bitmap(1, 1)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                g.CopyFromScreen(ctl.PointToScreen(New Point(x, y)), Point.Empty, New Size(1, 1))
+            End Using
+            Return bmp.GetPixel(0, 0)
+        End Using
+    End Function
+End Module

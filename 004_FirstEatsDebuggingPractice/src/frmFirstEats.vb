@@ -389,7 +389,7 @@ Public Class frmFirstEats
         Dim curBagelTotal As Decimal = intBagels * 1.25D
         Dim curCoffeeTotal As Decimal = intCoffees * 2.95D
         Dim curJuiceTotal As Decimal = intJuices * 1.5D
-        Dim curMilkTotal As Decimal = intMilks * 1.5D
+        Dim curMilkTotal As Decimal = intMilks * 1.25D
 
         ' Each group total is the group count times one fixed price. For example, 2 bagels and 1
         ' coffee give 2 × 1.25 + 1 × 2.95 = 5.45.

@@ -61,12 +61,12 @@ Public Class frmMousingAround
         mgrfBottom.DrawLine(mpenBottom, 100, 125, x, y)
         mgrfBottom.DrawLine(mpenBottom, 200, 175, x, y)
         'Calculate length of line A
-        differenceX = Math.Abs(mxOld - 100)
-        differenceY = Math.Abs(myOld - 125)
+        differenceX = Math.Abs(x - 100)
+        differenceY = Math.Abs(y - 125)
         lengthA = CSng(Math.Sqrt(differenceX ^ 2 + differenceY ^ 2))
         'Calculate length of line B
-        differenceX = Math.Abs(mxOld - 200)
-        differenceY = Math.Abs(myOld - 175)
+        differenceX = Math.Abs(x - 200)
+        differenceY = Math.Abs(y - 175)
         lengthB = CSng(Math.Sqrt(differenceX ^ 2 + differenceY ^ 2))
         'Set previous X and Y coordinate
         mxOld = x

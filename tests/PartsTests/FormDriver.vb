@@ -17,9 +17,12 @@ Module FormDriver
     End Sub
 
     ''' <summary>
-    ''' Runs the action while a timer answers each dialog that it opens, one answer a dialog: a
-    ''' dialog with a text box gets the answer typed and OK; another gets the button whose text is
-    ''' the answer, or its first button for "". Returns what each dialog showed, as "title|text".
+    ''' Runs the action while a timer answers each dialog that it opens, one answer a dialog: the
+    ''' dialog's button whose text is the answer is clicked; otherwise the answer's parts between
+    ''' "|" go to its fields from the top left, an empty part leaving its field (its list boxes where
+    ''' it has them, as a font dialog's name, style and size; else its text boxes, as an input box),
+    ''' and its OK, Open or Save button is clicked; "" clicks its first button. Returns what each
+    ''' dialog showed, as "title|text".
     ''' </summary>
     Function Answering(action As Action, ParamArray answers() As String) As List(Of String)
         Dim shown As New List(Of String)
@@ -37,10 +40,25 @@ Module FormDriver
                                             String.Join("|", controls.OfType(Of Label).Select(Function(l) l.Text)))
                     shown.Add(dialog.Text & "|" & text)
                     If answer Is Nothing Then dialog.Close() : Continue For
-                    Dim box As TextBox = controls.OfType(Of TextBox).FirstOrDefault()
-                    If box IsNot Nothing Then box.Text = answer : answer = "OK"
                     Dim buttons As List(Of Button) = controls.OfType(Of Button).ToList()
-                    Dim target As Button = If(answer = "", buttons.First(), buttons.First(Function(b) b.Text.Replace("&", "") = answer))
+                    Dim target As Button = If(answer = "", buttons.First(), buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer))
+                    If target Is Nothing Then
+                        Dim values() As String = answer.Split("|"c)
+                        Dim fields As List(Of Control) = controls.Where(Function(c) TypeOf c Is ListBox).ToList()
+                        If fields.Count = 0 Then fields = controls.Where(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox).ToList()
+                        fields = fields.OrderBy(Function(c) c.PointToScreen(Point.Empty).Y).ThenBy(Function(c) c.PointToScreen(Point.Empty).X).ToList()
+                        For i As Integer = 0 To values.Length - 1
+                            Dim value As String = values(i)
+                            If value = "" Then Continue For
+                            Dim list As ListBox = TryCast(fields(i), ListBox)
+                            If list Is Nothing Then
+                                fields(i).Text = value
+                            Else
+                                list.SelectedItem = list.Items.Cast(Of Object).First(Function(item) item.ToString() = value)
+                            End If
+                        Next
+                        target = buttons.First(Function(b) {"OK", "Open", "Save"}.Contains(b.Text.Replace("&", "")))
+                    End If
                     target.PerformClick()
                 Next
             End Sub
@@ -53,6 +71,15 @@ Module FormDriver
         End Try
         Return shown
     End Function
+
+    ''' <summary>Lets the form finish the repaints that are due, such as after a dialog closes.</summary>
+    Sub Settle()
+        Dim until As Date = Date.Now.AddMilliseconds(300)
+        Do While Date.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
 
     Function AllControls(parent As Control) As List(Of Control)
         Dim found As New List(Of Control)

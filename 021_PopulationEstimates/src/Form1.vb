@@ -33,7 +33,7 @@ Public Class Form1
 
         intElement = 0                                  ' set counter to first element of array 
 
-        Do Until inReading.Peek = -1
+        Do Until Line Is Nothing
             ' Each line needs at least three comma-separated fields: state, 2000 population and
             ' fractional change.
             strParts = Line.Split(","c)                     ' parse a line, set up all elements

@@ -20,7 +20,8 @@ Module FormDriver
     ''' Runs the action while a timer answers each dialog that it opens, one answer a dialog: the
     ''' dialog's button whose text is the answer is clicked; otherwise the answer's parts between
     ''' "|" go to its fields from the top left, an empty part leaving its field (its list boxes where
-    ''' it has them, as a font dialog's name, style and size; else its text boxes, as an input box),
+    ''' it has them, as a font dialog's name, style and size; else its text boxes and editable combo
+    ''' boxes, as an input box's answer or a file dialog's file name),
     ''' and its OK, Open or Save button is clicked; "" clicks its first button. Returns what each
     ''' dialog showed, as "title|text".
     ''' </summary>
@@ -45,7 +46,8 @@ Module FormDriver
                     If target Is Nothing Then
                         Dim values() As String = answer.Split("|"c)
                         Dim fields As List(Of Control) = controls.Where(Function(c) TypeOf c Is ListBox).ToList()
-                        If fields.Count = 0 Then fields = controls.Where(Function(c) TypeOf c Is TextBox OrElse TypeOf c Is ComboBox).ToList()
+                        If fields.Count = 0 Then fields = controls.Where(Function(c) TypeOf c Is TextBox OrElse
+                                                                           (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle <> ComboBoxStyle.DropDownList)).ToList()
                         fields = fields.OrderBy(Function(c) c.PointToScreen(Point.Empty).Y).ThenBy(Function(c) c.PointToScreen(Point.Empty).X).ToList()
                         For i As Integer = 0 To values.Length - 1
                             Dim value As String = values(i)

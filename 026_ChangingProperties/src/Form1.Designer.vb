@@ -30,6 +30,8 @@ Partial Class Form1
         Me.btnTextColor = New System.Windows.Forms.Button()
         Me.btnBackgroundColor = New System.Windows.Forms.Button()
         Me.btnResetBackgroundColor = New System.Windows.Forms.Button()
+        Me.btnResetLabelColor = New System.Windows.Forms.Button()
+        Me.btnResetTextColor = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'lblYourName
@@ -115,6 +117,16 @@ Partial Class Form1
         Me.btnLabelColor.Text = "Label Color Blue"
         Me.btnLabelColor.UseVisualStyleBackColor = False
         '
+        'btnResetLabelColor
+        '
+        Me.btnResetLabelColor.BackColor = System.Drawing.Color.LightGray
+        Me.btnResetLabelColor.Location = New System.Drawing.Point(279, 95)
+        Me.btnResetLabelColor.Name = "btnResetLabelColor"
+        Me.btnResetLabelColor.Size = New System.Drawing.Size(105, 23)
+        Me.btnResetLabelColor.TabIndex = 8
+        Me.btnResetLabelColor.Text = "Reset Label Color"
+        Me.btnResetLabelColor.UseVisualStyleBackColor = False
+        '
         'btnTextColor
         '
         Me.btnTextColor.BackColor = System.Drawing.Color.LightGray
@@ -124,6 +136,16 @@ Partial Class Form1
         Me.btnTextColor.TabIndex = 9
         Me.btnTextColor.Text = "Text Color Yellow"
         Me.btnTextColor.UseVisualStyleBackColor = False
+        '
+        'btnResetTextColor
+        '
+        Me.btnResetTextColor.BackColor = System.Drawing.Color.LightGray
+        Me.btnResetTextColor.Location = New System.Drawing.Point(279, 128)
+        Me.btnResetTextColor.Name = "btnResetTextColor"
+        Me.btnResetTextColor.Size = New System.Drawing.Size(105, 23)
+        Me.btnResetTextColor.TabIndex = 10
+        Me.btnResetTextColor.Text = "Reset Text Color"
+        Me.btnResetTextColor.UseVisualStyleBackColor = False
         '
         'btnBackgroundColor
         '
@@ -150,7 +172,9 @@ Partial Class Form1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.LightGray
-        Me.ClientSize = New System.Drawing.Size(292, 273)
+        Me.ClientSize = New System.Drawing.Size(398, 273)
+        Me.Controls.Add(Me.btnResetTextColor)
+        Me.Controls.Add(Me.btnResetLabelColor)
         Me.Controls.Add(Me.btnResetBackgroundColor)
         Me.Controls.Add(Me.btnBackgroundColor)
         Me.Controls.Add(Me.btnTextColor)
@@ -178,5 +202,7 @@ Partial Class Form1
     Friend WithEvents btnTextColor As System.Windows.Forms.Button
     Friend WithEvents btnBackgroundColor As System.Windows.Forms.Button
     Friend WithEvents btnResetBackgroundColor As System.Windows.Forms.Button
+    Friend WithEvents btnResetLabelColor As System.Windows.Forms.Button
+    Friend WithEvents btnResetTextColor As System.Windows.Forms.Button
 
 End Class

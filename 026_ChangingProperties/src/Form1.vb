@@ -46,7 +46,7 @@ Public Class Form1
     End Sub
 
     'Change label background back to original color
-    Private Sub btnResetLabelColor_Click(sender As Object, e As EventArgs)
+    Private Sub btnResetLabelColor_Click(sender As Object, e As EventArgs) Handles btnResetLabelColor.Click
         lblYourName.BackColor = System.Drawing.Color.LightGray
 
     End Sub
@@ -57,7 +57,7 @@ Public Class Form1
     End Sub
 
     'Change the text color back to original
-    Private Sub btnResetTextColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnResetTextColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetTextColor.Click
         lblYourName.ForeColor = System.Drawing.Color.Black
     End Sub
 

@@ -59,6 +59,7 @@ Public Class frmCityNamesConvert
             mintPop(i) = Convert.ToInt32(strInput.Substring(74, 9))
             mintHousingUnits(i) = Convert.ToInt32(strInput.Substring(83, 9))
             msngLandArea(i) = Convert.ToSingle(strInput.Substring(120, 12))
+            msngWaterArea(i) = Convert.ToSingle(strInput.Substring(132, 11))
             sngLatitude = Convert.ToSingle(strInput.Substring(143, 10))
             sngLongitude = Convert.ToSingle(strInput.Substring(153, 11))
             '
@@ -108,7 +109,7 @@ Public Class frmCityNamesConvert
             '
             ' display progress
             '
-            lblRead.Text = i.ToString("N0")
+            lblRead.Text = (i + 1).ToString("N0")
             ' Refresh repaints the label now, because the loop keeps the UI thread busy until the
             ' whole file is read.
             lblRead.Refresh()
@@ -159,7 +160,7 @@ Public Class frmCityNamesConvert
             '
             ' display progress
             '
-            lblSaved.Text = i.ToString("N0")
+            lblSaved.Text = (i + 1).ToString("N0")
             lblSaved.Refresh()
         Next
         '

@@ -1074,3 +1074,125 @@ Partial Public Class CustomersDataSet1
         End Property
     End Class
 End Class
+
+Namespace CustomersDataSet1TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve the customers, one query a method.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class tblCustomersTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private Const SelectCustomers As String = "SELECT ID, LastName, FirstName, CustNum, Address, City, State, Zip, Since, Last, Preferred, AcctBalance, Interests FROM tblCustomers"
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Private _connection As Global.Mono.Data.Sqlite.SqliteConnection
+        
+        Private _commandCollection() As Global.Mono.Data.Sqlite.SqliteCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        Private ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Private ReadOnly Property Connection() As Global.Mono.Data.Sqlite.SqliteConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New Global.Mono.Data.Sqlite.SqliteConnection("Data Source=|DataDirectory|/Customers.db")
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        Private ReadOnly Property CommandCollection() As Global.Mono.Data.Sqlite.SqliteCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.Mono.Data.Sqlite.SqliteCommand(7) {}
+            Me._commandCollection(0) = New Global.Mono.Data.Sqlite.SqliteCommand(SelectCustomers, Me.Connection)
+            Me._commandCollection(1) = New Global.Mono.Data.Sqlite.SqliteCommand(SelectCustomers, Me.Connection)
+            Me._commandCollection(2) = Me.NewCommand(" WHERE Interests LIKE @Interests", "@Interests", "%Outdoors%")
+            Me._commandCollection(3) = Me.NewCommand(" WHERE Interests LIKE @Interests", "@Interests", "%Self-Help%")
+            Me._commandCollection(4) = Me.NewCommand(" WHERE Preferred = @Preferred", "@Preferred", true)
+            Me._commandCollection(5) = Me.NewCommand(" WHERE AcctBalance > @AcctBalance", "@AcctBalance", 0)
+            Me._commandCollection(6) = Me.NewCommand(" WHERE AcctBalance = @AcctBalance", "@AcctBalance", 0)
+            Me._commandCollection(7) = Me.NewCommand(" WHERE State = @State", "@State", "TX")
+        End Sub
+        
+        Private Function NewCommand(ByVal where As String, ByVal parameter As String, ByVal value As Object) As Global.Mono.Data.Sqlite.SqliteCommand
+            Dim command As New Global.Mono.Data.Sqlite.SqliteCommand(SelectCustomers & where, Me.Connection)
+            command.Parameters.AddWithValue(parameter, value)
+            Return command
+        End Function
+        
+        Private Function FillBy(ByVal index As Integer, ByVal dataTable As CustomersDataSet1.tblCustomersDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(index)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        Public Overloads Overridable Function Fill(ByVal dataTable As CustomersDataSet1.tblCustomersDataTable) As Integer
+            Return Me.FillBy(0, dataTable)
+        End Function
+        
+        Public Overloads Overridable Function All(ByVal dataTable As CustomersDataSet1.tblCustomersDataTable) As Integer
+            Return Me.FillBy(1, dataTable)
+        End Function
+        
+        Public Overloads Overridable Function Outdoors(ByVal dataTable As CustomersDataSet1.tblCustomersDataTable) As Integer
+            Return Me.FillBy(2, dataTable)
+        End Function
+        
+        Public Overloads Overridable Function Self_Help(ByVal dataTable As CustomersDataSet1.tblCustomersDataTable) As Integer
+            Return Me.FillBy(3, dataTable)
+        End Function
+        
+        Public Overloads Overridable Function Preferred(ByVal dataTable As CustomersDataSet1.tblCustomersDataTable) As Integer
+            Return Me.FillBy(4, dataTable)
+        End Function
+        
+        Public Overloads Overridable Function Payable(ByVal dataTable As CustomersDataSet1.tblCustomersDataTable) As Integer
+            Return Me.FillBy(5, dataTable)
+        End Function
+        
+        Public Overloads Overridable Function Current(ByVal dataTable As CustomersDataSet1.tblCustomersDataTable) As Integer
+            Return Me.FillBy(6, dataTable)
+        End Function
+        
+        Public Overloads Overridable Function Texas(ByVal dataTable As CustomersDataSet1.tblCustomersDataTable) As Integer
+            Return Me.FillBy(7, dataTable)
+        End Function
+    End Class
+End Namespace

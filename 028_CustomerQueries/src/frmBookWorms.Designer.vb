@@ -71,6 +71,8 @@ Partial Class frmBookWorms
         '
         'DataGridView1
         '
+        ' Under Mono a grid that shows its new-row line hides the rows filled in Load.
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.LastNameDataGridViewTextBoxColumn, Me.FirstNameDataGridViewTextBoxColumn, Me.CustNumDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.CityDataGridViewTextBoxColumn, Me.StateDataGridViewTextBoxColumn, Me.ZipDataGridViewTextBoxColumn, Me.SinceDataGridViewTextBoxColumn, Me.LastDataGridViewTextBoxColumn, Me.PreferredDataGridViewCheckBoxColumn, Me.AcctBalanceDataGridViewTextBoxColumn, Me.InterestsDataGridViewTextBoxColumn})

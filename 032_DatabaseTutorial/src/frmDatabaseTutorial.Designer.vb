@@ -48,6 +48,8 @@ Partial Class frmDatabaseTutorial
         '
         'dgvNEC
         '
+        ' Under Mono a grid that shows its new-row line hides the rows filled in Load.
+        Me.dgvNEC.AllowUserToAddRows = False
         Me.dgvNEC.AutoGenerateColumns = False
         Me.dgvNEC.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvNEC.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.LastDataGridViewTextBoxColumn, Me.FirstDataGridViewTextBoxColumn, Me.AreaDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.CityDataGridViewTextBoxColumn, Me.StateDataGridViewTextBoxColumn, Me.ZipDataGridViewTextBoxColumn, Me.PhoneDataGridViewTextBoxColumn, Me.ExperienceDataGridViewTextBoxColumn, Me.DegreeDataGridViewTextBoxColumn, Me.LicenseDataGridViewTextBoxColumn, Me.SSNDataGridViewTextBoxColumn, Me.SpouseDataGridViewTextBoxColumn})

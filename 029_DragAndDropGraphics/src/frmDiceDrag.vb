@@ -22,8 +22,9 @@ Public Class frmDiceDrag
         mblnpic1 = True
         ' The flag must be set before DoDragDrop, because that call blocks while
         ' pnlTarget_DragDrop runs and reads the flag. A drag that is cancelled or released outside
-        ' the box returns None, and the flag is then cleared.
-        If pic1.DoDragDrop(pic1.Image, DragDropEffects.Move) = DragDropEffects.None Then mblnpic1 = False
+        ' the box returns None, and the flag is then cleared. The image goes in under the Bitmap
+        ' format by name, since Mono lists a bare Bitmap only under its type name.
+        If pic1.DoDragDrop(New DataObject(DataFormats.Bitmap, pic1.Image), DragDropEffects.Move) = DragDropEffects.None Then mblnpic1 = False
 
     End Sub
 
@@ -32,7 +33,7 @@ Public Class frmDiceDrag
     Private Sub pic2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic2.MouseDown
 
         mblnpic2 = True
-        If pic2.DoDragDrop(pic2.Image, DragDropEffects.Move) = DragDropEffects.None Then mblnpic2 = False
+        If pic2.DoDragDrop(New DataObject(DataFormats.Bitmap, pic2.Image), DragDropEffects.Move) = DragDropEffects.None Then mblnpic2 = False
 
     End Sub
 
@@ -42,7 +43,7 @@ Public Class frmDiceDrag
     Private Sub pic3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic3.MouseDown
 
         mblnpic3 = True
-        If pic3.DoDragDrop(pic3.Image, DragDropEffects.Move) = DragDropEffects.None Then mblnpic3 = False
+        If pic3.DoDragDrop(New DataObject(DataFormats.Bitmap, pic3.Image), DragDropEffects.Move) = DragDropEffects.None Then mblnpic3 = False
 
     End Sub
 
@@ -51,7 +52,7 @@ Public Class frmDiceDrag
     Private Sub pic4_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic4.MouseDown
 
         mblnpic4 = True
-        If pic4.DoDragDrop(pic4.Image, DragDropEffects.Move) = DragDropEffects.None Then mblnpic4 = False
+        If pic4.DoDragDrop(New DataObject(DataFormats.Bitmap, pic4.Image), DragDropEffects.Move) = DragDropEffects.None Then mblnpic4 = False
 
     End Sub
 
@@ -60,7 +61,7 @@ Public Class frmDiceDrag
     Private Sub pic5_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic5.MouseDown
 
         mblnpic5 = True
-        If pic5.DoDragDrop(pic5.Image, DragDropEffects.Move) = DragDropEffects.None Then mblnpic5 = False
+        If pic5.DoDragDrop(New DataObject(DataFormats.Bitmap, pic5.Image), DragDropEffects.Move) = DragDropEffects.None Then mblnpic5 = False
 
     End Sub
 
@@ -69,7 +70,7 @@ Public Class frmDiceDrag
     Private Sub pic6_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic6.MouseDown
 
         mblnpic6 = True
-        If pic6.DoDragDrop(pic6.Image, DragDropEffects.Move) = DragDropEffects.None Then mblnpic6 = False
+        If pic6.DoDragDrop(New DataObject(DataFormats.Bitmap, pic6.Image), DragDropEffects.Move) = DragDropEffects.None Then mblnpic6 = False
 
     End Sub
 

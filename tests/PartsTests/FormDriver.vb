@@ -10,10 +10,10 @@ Imports Xunit
 ''' </summary>
 Module FormDriver
 
-    ''' <summary>Raises the named event of the control through its protected On... method.</summary>
-    Sub Raise(ctl As Control, eventName As String, e As EventArgs)
-        ctl.GetType().GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public,
-                                Nothing, {e.GetType()}, Nothing).Invoke(ctl, {e})
+    ''' <summary>Raises the named event of the control or timer through its protected On... method.</summary>
+    Sub Raise(target As Object, eventName As String, e As EventArgs)
+        target.GetType().GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public,
+                                   Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
 
     ''' <summary>

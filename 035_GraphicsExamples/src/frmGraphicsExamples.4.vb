@@ -272,9 +272,10 @@ Partial Public Class frmGraphicsExamples
     End Sub
 
     Private Sub btnFillsClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFillsClear.Click
-        ' Changing BackColor repaints the tab. That erases the fills, because they were drawn
-        ' directly on screen and are not kept.
+        ' Repainting the tab erases the fills, because they were drawn directly on screen and are
+        ' not kept. Refresh repaints it on every click, also once BackColor already has this value.
         Me.tabFills.BackColor = Color.FromArgb(247, 247, 247)
+        Me.tabFills.Refresh()
     End Sub
 
     Private Sub radFillsRectangle_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles radFillsRectangle.MouseHover
@@ -300,6 +301,7 @@ Partial Public Class frmGraphicsExamples
     Private Sub btnFillsClear_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFillsClear.MouseHover
         rtbFillsOut.Clear()
         rtbFillsOut.AppendText(" tabFills.BackColor = Color.FromArgb(247, 247, 247)" + vbCrLf)
+        rtbFillsOut.AppendText(" tabFills.Refresh()" + vbCrLf)
     End Sub
 
     Private Sub btnFillsExit_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFillsExit.MouseHover

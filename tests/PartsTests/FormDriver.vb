@@ -28,11 +28,20 @@ Module FormDriver
     Function Answering(action As Action, ParamArray answers() As String) As List(Of String)
         Dim shown As New List(Of String)
         Dim known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim seen As New HashSet(Of Form)
+        Dim answered As New Dictionary(Of Form, Date)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
+                ' A dialog that its answer left open is closed after a while, so the test fails instead of hanging.
+                For Each stuck As Form In answered.Keys.Where(Function(d) d.Visible AndAlso Date.Now > answered(d).AddSeconds(5)).ToList()
+                    answered.Remove(stuck)
+                    stuck.Close()
+                Next
                 For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
                     If known.Contains(dialog) OrElse Not dialog.Visible Then Continue For
+                    ' A dialog is answered on the tick after it shows, once it has filled in its fields.
+                    If seen.Add(dialog) Then Continue For
                     known.Add(dialog)
                     Dim answer As String = If(shown.Count < answers.Length, answers(shown.Count), Nothing)
                     Dim controls As List(Of Control) = AllControls(dialog)
@@ -61,6 +70,7 @@ Module FormDriver
                         Next
                         target = buttons.First(Function(b) {"OK", "Open", "Save"}.Contains(b.Text.Replace("&", "")))
                     End If
+                    answered(dialog) = Date.Now
                     target.PerformClick()
                 Next
             End Sub

@@ -5,7 +5,7 @@ Public Class PopulationEstimatesTests
     Public Sub EstimatesListsEveryStateOfTheChosenFile()
         Dim frm As New Population_Estimates.Form1
         frm.Show()
-        Dim shown As List(Of String) = Answering(Sub() frm.btnEstimates.PerformClick(), "Open")
+        Dim shown As List(Of String) = Answering(Sub() frm.btnEstimates.PerformClick(), IO.Path.GetFullPath("PopEst.dat"))
         Assert.Single(shown)
         Dim lines() As String = frm.rtbOut.Lines
         Assert.Equal("State            2000 Pop.  %Change  2030 Est.", lines(2))

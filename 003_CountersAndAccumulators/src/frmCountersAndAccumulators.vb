@@ -15,7 +15,7 @@ Public Class frmCountersAndAccumulators
     End Sub
 
     Private Sub btnAccum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccum.Click
-        mshoAccum = CShort(mshoAccum + Convert.ToInt16(txtAccum.Text))
+        mshoAccum = CShort(mshoAccum + Val(txtAccum.Text))
         lblAccum.Text = mshoAccum.ToString
     End Sub
 

@@ -65,7 +65,8 @@ Partial Class frmGuessingGame
         Me.nudGuess.Name = "nudGuess"
         Me.nudGuess.Size = New System.Drawing.Size(64, 26)
         Me.nudGuess.TabIndex = 5
-        Me.nudGuess.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        ' Under Mono an up-down box with TextAlign Right draws its number hidden behind the arrows.
+        Me.nudGuess.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.nudGuess.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'lblResponse

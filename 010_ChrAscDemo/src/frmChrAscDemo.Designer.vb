@@ -41,7 +41,8 @@ Partial Class frmChrAscDemo
         Me.nudChr.Name = "nudChr"
         Me.nudChr.Size = New System.Drawing.Size(75, 26)
         Me.nudChr.TabIndex = 0
-        Me.nudChr.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        ' Under Mono an up-down box with TextAlign Right draws its number hidden behind the arrows.
+        Me.nudChr.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.nudChr.Value = New Decimal(New Integer() {32, 0, 0, 0})
         '
         'lblChr

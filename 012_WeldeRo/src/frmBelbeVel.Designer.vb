@@ -63,7 +63,8 @@ Partial Class frmBelbeVel
         Me.nudNum.Name = "nudNum"
         Me.nudNum.Size = New System.Drawing.Size(57, 26)
         Me.nudNum.TabIndex = 13
-        Me.nudNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        ' Under Mono an up-down box with TextAlign Right draws its number hidden behind the arrows.
+        Me.nudNum.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.nudNum.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'lblAdmission

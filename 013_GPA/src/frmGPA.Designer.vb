@@ -103,7 +103,8 @@ Partial Class frmGPA
         Me.nudGPA.Name = "nudGPA"
         Me.nudGPA.Size = New System.Drawing.Size(57, 26)
         Me.nudGPA.TabIndex = 0
-        Me.nudGPA.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        ' Under Mono an up-down box with TextAlign Right draws its number hidden behind the arrows.
+        Me.nudGPA.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'Label1
         '

@@ -64,7 +64,8 @@ Partial Class frmLargest
         Me.nudNum1.Name = "nudNum1"
         Me.nudNum1.Size = New System.Drawing.Size(57, 26)
         Me.nudNum1.TabIndex = 3
-        Me.nudNum1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        ' Under Mono an up-down box with TextAlign Right draws its number hidden behind the arrows.
+        Me.nudNum1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.nudNum1.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'nudNum2
@@ -76,7 +77,7 @@ Partial Class frmLargest
         Me.nudNum2.Name = "nudNum2"
         Me.nudNum2.Size = New System.Drawing.Size(57, 26)
         Me.nudNum2.TabIndex = 4
-        Me.nudNum2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nudNum2.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.nudNum2.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'nudNum3
@@ -88,7 +89,7 @@ Partial Class frmLargest
         Me.nudNum3.Name = "nudNum3"
         Me.nudNum3.Size = New System.Drawing.Size(57, 26)
         Me.nudNum3.TabIndex = 5
-        Me.nudNum3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nudNum3.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.nudNum3.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'lblLargest

@@ -42,7 +42,7 @@ Partial Class Form1
         Me.lblYourName.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblYourName.Location = New System.Drawing.Point(0, 0)
         Me.lblYourName.Name = "lblYourName"
-        Me.lblYourName.Size = New System.Drawing.Size(295, 23)
+        Me.lblYourName.Size = New System.Drawing.Size(401, 23)
         Me.lblYourName.TabIndex = 0
         Me.lblYourName.Text = "Your Name Goes Here"
         Me.lblYourName.TextAlign = System.Drawing.ContentAlignment.TopCenter

@@ -42,7 +42,8 @@ Partial Class frmMain
         Me.nudMidterm.Name = "nudMidterm"
         Me.nudMidterm.Size = New System.Drawing.Size(67, 26)
         Me.nudMidterm.TabIndex = 0
-        Me.nudMidterm.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        ' Under Mono an up-down box with TextAlign Right draws its number hidden behind the arrows.
+        Me.nudMidterm.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'nudPaper
         '
@@ -51,7 +52,7 @@ Partial Class frmMain
         Me.nudPaper.Name = "nudPaper"
         Me.nudPaper.Size = New System.Drawing.Size(67, 26)
         Me.nudPaper.TabIndex = 1
-        Me.nudPaper.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nudPaper.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'nudFinal
         '
@@ -60,7 +61,7 @@ Partial Class frmMain
         Me.nudFinal.Name = "nudFinal"
         Me.nudFinal.Size = New System.Drawing.Size(67, 26)
         Me.nudFinal.TabIndex = 2
-        Me.nudFinal.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.nudFinal.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'Label1
         '

@@ -28,6 +28,8 @@ Public Class ChangingPropertiesTests
         frm.Show()
         frm.btnLabelColor.PerformClick()
         Assert.Equal(Color.Blue, frm.lblYourName.BackColor)
+        ' The name band reaches the right edge of the form.
+        Assert.Equal(Color.Blue.ToArgb(), ScreenColor(frm, frm.ClientSize.Width - 1, 5).ToArgb())
         frm.btnResetLabelColor.PerformClick()
         Assert.Equal(Color.LightGray, frm.lblYourName.BackColor)
         frm.btnTextColor.PerformClick()

@@ -31,4 +31,13 @@ Public Class ChrAscDemoTests
         Assert.StartsWith("Asc(string)", frm.rtbOut.Text)
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub TheCodeShowsWholeInItsBox()
+        Dim frm As New ChrAscDemo.frmChrAscDemo
+        frm.Show()
+        frm.nudChr.Value = 126
+        Assert.True(ShowsWholeNumber(frm.nudChr))
+        frm.Close()
+    End Sub
 End Class

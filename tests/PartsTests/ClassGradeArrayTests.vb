@@ -31,4 +31,17 @@ Public Class ClassGradeArrayTests
         Assert.False(frm.btnAverage.Enabled)
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub TheThreeScoresShowWholeInTheirBoxes()
+        Dim frm As New ClassGradeArray.frmMain
+        frm.Show()
+        frm.nudMidterm.Value = 100
+        Assert.True(ShowsWholeNumber(frm.nudMidterm))
+        frm.nudPaper.Value = 100
+        Assert.True(ShowsWholeNumber(frm.nudPaper))
+        frm.nudFinal.Value = 100
+        Assert.True(ShowsWholeNumber(frm.nudFinal))
+        frm.Close()
+    End Sub
 End Class

@@ -112,4 +112,22 @@ Module FormDriver
             Return bmp.GetPixel(0, 0)
         End Using
     End Function
+
+    ''' <summary>
+    ''' Whether the up-down box shows its whole number on the screen: ink in its text part left of
+    ''' its arrows as wide as the number and clear of them, rather than digits hidden by the arrows.
+    ''' </summary>
+    Function ShowsWholeNumber(box As NumericUpDown) As Boolean
+        Settle()
+        Dim arrows As Control = box.Controls.Cast(Of Control).First(Function(c) Not TypeOf c Is TextBox)
+        Using bmp As New Bitmap(arrows.Left, box.ClientSize.Height)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                g.CopyFromScreen(box.PointToScreen(Point.Empty), Point.Empty, bmp.Size)
+            End Using
+            Dim inked As List(Of Integer) = Enumerable.Range(0, bmp.Width).Where(
+                Function(x) Enumerable.Range(0, bmp.Height).Any(Function(y) bmp.GetPixel(x, y).GetBrightness() < 0.5)).ToList()
+            Dim width As Integer = TextRenderer.MeasureText(box.Text, box.Font, Size.Empty, TextFormatFlags.NoPadding).Width
+            Return inked.Count > 0 AndAlso inked.Max() - inked.Min() + 1 >= width * 0.8 AndAlso inked.Max() < bmp.Width - 2
+        End Using
+    End Function
 End Module

@@ -21,4 +21,13 @@ Public Class GPATests
         Next
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub TheGpaShowsWholeInItsBox()
+        Dim frm As New GPA.frmGPA
+        frm.Show()
+        frm.nudGPA.Value = 3.25D
+        Assert.True(ShowsWholeNumber(frm.nudGPA))
+        frm.Close()
+    End Sub
 End Class

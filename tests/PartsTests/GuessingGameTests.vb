@@ -27,4 +27,13 @@ Public Class GuessingGameTests
         Assert.True(frm.btnStart.Enabled)
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub TheGuessShowsWholeInItsBox()
+        Dim frm As New GuessingGame.frmGuessingGame
+        frm.Show()
+        frm.nudGuess.Value = 100
+        Assert.True(ShowsWholeNumber(frm.nudGuess))
+        frm.Close()
+    End Sub
 End Class

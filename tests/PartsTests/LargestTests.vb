@@ -22,4 +22,17 @@ Public Class LargestTests
         Next
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub TheThreeNumbersShowWholeInTheirBoxes()
+        Dim frm As New Largest.frmLargest
+        frm.Show()
+        frm.nudNum1.Value = 10
+        Assert.True(ShowsWholeNumber(frm.nudNum1))
+        frm.nudNum2.Value = 10
+        Assert.True(ShowsWholeNumber(frm.nudNum2))
+        frm.nudNum3.Value = 10
+        Assert.True(ShowsWholeNumber(frm.nudNum3))
+        frm.Close()
+    End Sub
 End Class

@@ -20,4 +20,13 @@ Public Class WeldeRoTests
         Next
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub TheGroupSizeShowsWholeInItsBox()
+        Dim frm As New WeldeRo.frmBelbeVel
+        frm.Show()
+        frm.nudNum.Value = 100
+        Assert.True(ShowsWholeNumber(frm.nudNum))
+        frm.Close()
+    End Sub
 End Class

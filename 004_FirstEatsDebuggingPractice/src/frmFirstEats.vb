@@ -14,9 +14,9 @@ Public Class frmFirstEats
 
         ' Displays one plain bagel when user selects the plain-bagel check box.
         If chkPlain.Checked = True Then
-            ' This also runs when nudPlain_ValueChanged ticks the box, so any change that moves
-            ' the count up from zero ends with the count set to 1.
-            nudPlain.Value = 1
+            ' This also runs when nudPlain_ValueChanged ticks the box, so a count already above
+            ' zero is kept; only a tick on a zero count sets it to 1.
+            If nudPlain.Value = 0 Then nudPlain.Value = 1
         Else
             ' Unticking clears the count, whatever it was.
             nudPlain.Value = 0
@@ -28,7 +28,7 @@ Public Class frmFirstEats
 
         ' Displays one wheat bagel when user selects the wheat-bagel check box.
         If chkWheat.Checked = True Then
-            nudWheat.Value = 1
+            If nudWheat.Value = 0 Then nudWheat.Value = 1
         Else
             nudWheat.Value = 0
         End If
@@ -39,7 +39,7 @@ Public Class frmFirstEats
 
         ' Displays one cinnamon bagel when user selects the cinnamon-bagel check box.
         If chkCinnamon.Checked = True Then
-            nudCinnamon.Value = 1
+            If nudCinnamon.Value = 0 Then nudCinnamon.Value = 1
         Else
             nudCinnamon.Value = 0
         End If
@@ -50,7 +50,7 @@ Public Class frmFirstEats
 
         ' Displays one blueberry bagel when user selects the blueberry-bagel check box.
         If chkBlueberry.Checked = True Then
-            nudBlueberry.Value = 1
+            If nudBlueberry.Value = 0 Then nudBlueberry.Value = 1
         Else
             nudBlueberry.Value = 0
         End If
@@ -61,7 +61,7 @@ Public Class frmFirstEats
 
         ' Displays one regular coffee when user selects the regular-coffee check box.
         If chkRegular.Checked = True Then
-            nudRegular.Value = 1
+            If nudRegular.Value = 0 Then nudRegular.Value = 1
         Else
             nudRegular.Value = 0
         End If
@@ -72,7 +72,7 @@ Public Class frmFirstEats
 
         ' Displays one latte when user selects the latte check box.
         If chkLatte.Checked = True Then
-            nudLatte.Value = 1
+            If nudLatte.Value = 0 Then nudLatte.Value = 1
         Else
             nudLatte.Value = 0
         End If
@@ -83,7 +83,7 @@ Public Class frmFirstEats
 
         ' Displays one espresso when user selects the espresso check box.
         If chkEspresso.Checked = True Then
-            nudEspresso.Value = 1
+            If nudEspresso.Value = 0 Then nudEspresso.Value = 1
         Else
             nudEspresso.Value = 0
         End If
@@ -94,7 +94,7 @@ Public Class frmFirstEats
 
         ' Displays one cappuccino when user selects the capuccino check box.
         If chkCappuccino.Checked = True Then
-            nudCappuccino.Value = 1
+            If nudCappuccino.Value = 0 Then nudCappuccino.Value = 1
         Else
             nudCappuccino.Value = 0
         End If
@@ -105,7 +105,7 @@ Public Class frmFirstEats
 
         ' Displays one orange juice when user selects the orange-juice check box.
         If chkOrange.Checked = True Then
-            nudOrange.Value = 1
+            If nudOrange.Value = 0 Then nudOrange.Value = 1
         Else
             nudOrange.Value = 0
         End If
@@ -116,7 +116,7 @@ Public Class frmFirstEats
 
         ' Displays one tomato juice when user selects the tomato-juice check box.
         If chkTomato.Checked = True Then
-            nudTomato.Value = 1
+            If nudTomato.Value = 0 Then nudTomato.Value = 1
         Else
             nudTomato.Value = 0
         End If
@@ -127,7 +127,7 @@ Public Class frmFirstEats
 
         ' Displays one cranberry juice when user selects the cranberry-juice check box.
         If chkCranberry.Checked = True Then
-            nudCranberry.Value = 1
+            If nudCranberry.Value = 0 Then nudCranberry.Value = 1
         Else
             nudCranberry.Value = 0
         End If
@@ -138,7 +138,7 @@ Public Class frmFirstEats
 
         ' Displays one two-percent milk when user selects the two-percent milk check box.
         If chk2Percent.Checked = True Then
-            nud2Percent.Value = 1
+            If nud2Percent.Value = 0 Then nud2Percent.Value = 1
         Else
             nud2Percent.Value = 0
         End If
@@ -149,7 +149,7 @@ Public Class frmFirstEats
 
         ' Displays one skim milk when user selects the skim check box.
         If chkSkim.Checked = True Then
-            nudSkim.Value = 1
+            If nudSkim.Value = 0 Then nudSkim.Value = 1
         Else
             nudSkim.Value = 0
         End If
@@ -160,7 +160,7 @@ Public Class frmFirstEats
 
         ' Adds one chocolate milk to the bill if user selects the chocolate-milk check box.
         If chkChocolate.Checked = True Then
-            nudChocolate.Value = 1
+            If nudChocolate.Value = 0 Then nudChocolate.Value = 1
         Else
             nudChocolate.Value = 0
         End If
@@ -394,10 +394,9 @@ Public Class frmFirstEats
         ' Each group total is the group count times one fixed price. For example, 2 bagels and 1
         ' coffee give 2 × 1.25 + 1 × 2.95 = 5.45.
         Dim curSubTotal As Decimal = curBagelTotal + curCoffeeTotal + curJuiceTotal + curMilkTotal
-        ' The rate literal is a Single, so this multiply is done in Single and then converted back
-        ' to Decimal, which makes the tax only approximately exact. For example, 5.45 × 0.075
-        ' gives about 0.40875.
-        Dim curSalesTax As Decimal = curSubTotal * .075F
+        ' The rate literal is a Decimal, so the tax is exact. For example, 5.45 × 0.075 gives
+        ' 0.40875.
+        Dim curSalesTax As Decimal = curSubTotal * .075D
         Dim curTotal As Decimal = curSubTotal + curSalesTax
 
         ' The "c" format rounds to the current culture's currency digits. For example, 0.40875 is

@@ -67,8 +67,8 @@ Public Class frmPaintTutorial
             xDown = e.X
             yDown = e.Y
             'Make sure that the brush size doesn't overwrite the drawing area
-            If xDown > 500 Then xDown = 500 - intBrushSize
-            If yDown > 500 Then yDown = 500 - intBrushSize
+            If xDown > 500 - intBrushSize Then xDown = 500 - intBrushSize
+            If yDown > 500 - intBrushSize Then yDown = 500 - intBrushSize
             'Fill in the selected location with an ellipse that equals the brush size set with the NumericUpDown
             mgrfPainter.FillEllipse(New SolidBrush(mclrSelected), xDown, yDown, intBrushSize, intBrushSize)
         End If
@@ -157,7 +157,7 @@ Public Class frmPaintTutorial
 
     Private Sub btnFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFont.Click
         'Allow user to select a font and text size using the FontDialog
-        fntDialog.ShowDialog()
+        If fntDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         mstrFont = fntDialog.Font.Name
         ' The font size is rounded to a whole number. For example, 10.5 becomes 10 and 11.5
         ' becomes 12.

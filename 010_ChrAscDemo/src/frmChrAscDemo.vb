@@ -50,7 +50,9 @@ Public Class frmChrAscDemo
         Catch
             ' message
             rtbOut.Clear()
-            ' On failure the same explanation is shown, and lblAsc keeps its previous result.
+            ' On failure the same explanation is shown, and lblAsc is cleared so that no earlier
+            ' result stays beside it.
+            lblAsc.Text = ""
             rtbOut.AppendText("Asc(string)" & vbCrLf)
             rtbOut.AppendText("Takes a character and converts it" & vbCrLf)
             rtbOut.AppendText("to its numeric value. Common" & vbCrLf)

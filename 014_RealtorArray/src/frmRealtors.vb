@@ -25,9 +25,9 @@ Public Class frmRealtors
         Dim difference As Single = 1000000
 
         For index = 0 To max
-            ' InputBox returns a string that is converted to Short. Cancel, an empty answer or
-            ' non-numeric text makes this conversion throw.
-            listings(index) = InputBox("How many homes do you have listed?")
+            ' Val reads the number at the start of the answer, so Cancel, an empty answer or
+            ' non-numeric text counts as 0 homes.
+            listings(index) = Val(InputBox("How many homes do you have listed?"))
             ' total is a Short, so a sum above 32767 throws an overflow.
             total = total + listings(index)
         Next
@@ -68,7 +68,7 @@ Public Class frmRealtors
         Dim total As Short
         Dim avg As Single
         For index = 0 To max
-            listings(index) = InputBox("How many homes do you have listed?")
+            listings(index) = Val(InputBox("How many homes do you have listed?"))
         Next
 
         For index = 0 To max
@@ -103,7 +103,7 @@ Public Class frmRealtors
         rtbOut.Clear()
 
         For index = 0 To max
-            listings(index) = InputBox("How many homes do you have listed?")
+            listings(index) = Val(InputBox("How many homes do you have listed?"))
             total = total + listings(index)
 
             rtbOut.AppendText(listings(index).ToString() & ControlChars.NewLine)

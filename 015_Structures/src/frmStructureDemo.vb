@@ -55,8 +55,8 @@ Public Class frmStructureDemo
     End Sub
 
     ''' <summary>
-    ''' Load must run first: until then the names are Nothing and PadRight throws. Gross is
-    ''' recomputed on every click.
+    ''' Before Load the names are Nothing and are shown blank, with zero hours, rate and gross.
+    ''' Gross is recomputed on every click.
     ''' </summary>
     Private Sub btnPay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPay.Click
         Dim strOutput As String
@@ -77,7 +77,7 @@ Public Class frmStructureDemo
             Employee(intCounter).decGross = Employee(intCounter).sngHours * Employee(intCounter).decPayRate
             ' Widths 6, 7, 5, 6 and 10 line up under the title only in the monospaced output font;
             ' PadRight and PadLeft never truncate, so longer text pushes later columns right.
-            strOutput = Employee(intCounter).strFirst.PadRight(6) & Employee(intCounter).strLast.PadRight(7) & _
+            strOutput = If(Employee(intCounter).strFirst, "").PadRight(6) & If(Employee(intCounter).strLast, "").PadRight(7) & _
             Employee(intCounter).sngHours.ToString("n1").PadLeft(5) & Employee(intCounter).decPayRate.ToString("c").PadLeft(6) & _
             Employee(intCounter).decGross.ToString("c").PadLeft(10)
             rtbOut.AppendText(strOutput & vbNewLine)

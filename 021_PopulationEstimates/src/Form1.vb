@@ -26,7 +26,7 @@ Public Class Form1
         rtbOut.AppendText("State            2000 Pop.  %Change  2030 Est.")                                ' print states, column heads
         rtbOut.AppendText(ControlChars.NewLine)                                                           ' end line
 
-        ofdPop.ShowDialog() 
+        If ofdPop.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         inReading = New StreamReader(ofdPop.FileName)   ' open, specify caraige control
         Line = inReading.ReadLine()                     ' read first line

@@ -34,7 +34,7 @@ Public Class frmStudTestScores
         Dim istrRead As IO.StreamReader
 
         ' Get the file name
-        ofdScores.ShowDialog()
+        If ofdScores.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Reopen the file
         istrRead = New IO.StreamReader(ofdScores.FileName)
@@ -278,7 +278,7 @@ Public Class frmStudTestScores
         Dim ostrSave As IO.StreamWriter
 
         ' Get the file name
-        sfdGrades.ShowDialog()
+        If sfdGrades.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Setup the output file
         ostrSave = New IO.StreamWriter(sfdGrades.FileName)
         ' Clear the RTB

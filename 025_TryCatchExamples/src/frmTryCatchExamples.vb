@@ -41,14 +41,18 @@ Public Class frmTryCatchExamples
         Dim sngFTPercent As Single
 
         Try
-            ' Only OverflowException is caught below, raised for values above 32767; a blank box
-            ' raises FormatException, which this handler does not catch.
+            ' OverflowException is raised for values above 32767; a blank box raises
+            ' FormatException. Each has its own Catch below.
             intFTAttempts = Convert.ToInt16(txtFTAttempts2.Text)
             intFTMade = Convert.ToInt16(txtFtMade2.Text)
             sngFTPercent = intFTMade / intFTAttempts
 
         Catch Ex As OverflowException
             MessageBox.Show("Too Big! Please try smaller numbers.", "Exception Handled", _
+            MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+
+        Catch Ex As FormatException
+            MessageBox.Show("No data. Please enter attempts and made.", "Exception Handled", _
             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         Finally

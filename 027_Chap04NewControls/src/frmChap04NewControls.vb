@@ -62,8 +62,9 @@ Public Class frmChap04NewControls
 
         If IsNumeric(txtAge.Text) Then
             ' Int16 is wide enough to hold typed values above 120, such as 500, so they can be
-            ' clamped instead of being rejected by a Byte.
-            bytAge = Convert.ToInt16(txtAge.Text)
+            ' clamped instead of being rejected by a Byte. CDbl reads any numeric text, such as
+            ' "12.5" (rounded to 12), and a value past Int16's range is held at its edge first.
+            bytAge = Convert.ToInt16(Math.Max(Math.Min(CDbl(txtAge.Text), Int16.MaxValue), Int16.MinValue))
 
             ' The nud rejects any value outside its Minimum of 1 and Maximum of 120, so the number
             ' is clamped before it is assigned. For example, "0" becomes 1 and "200" becomes 120.
@@ -343,10 +344,11 @@ Public Class frmChap04NewControls
         Dim strAge As String
         Dim bytAge As Byte
 
-        ' Convert.ToByte accepts whole-number text from 0 to 255. For example, "45" puts 45 in
-        ' lblYourAge. No 1 to 120 clamp is applied here.
+        ' Byte.TryParse accepts whole-number text from 0 to 255. For example, "45" puts 45 in
+        ' lblYourAge. Cancel or any other text leaves the label as it was. No 1 to 120 clamp is
+        ' applied here.
         strAge = InputBox("Enter your age.", "Your Title Goes Here")
-        bytAge = Convert.ToByte(strAge)
+        If Not Byte.TryParse(strAge, bytAge) Then Exit Sub
         lblYourAge.Text = bytAge.ToString
 
     End Sub 'btnInputBox_Click
@@ -389,7 +391,7 @@ Public Class frmChap04NewControls
         ' The third argument is the text already filled into the input box. "18" matches the nud's
         ' starting value.
         strAge = InputBox("Enter your age.", "Your Title Goes Here", "18")
-        bytAge = Convert.ToByte(strAge)
+        If Not Byte.TryParse(strAge, bytAge) Then Exit Sub
         lblYourAge.Text = bytAge.ToString
 
     End Sub 'btnInputBoxPrompt_Click

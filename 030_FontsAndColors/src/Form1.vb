@@ -36,7 +36,7 @@ Public Class Form1
         ' read.
         Dim styleFont As FontStyle = Nothing
 
-        dlgFont.ShowDialog()
+        If dlgFont.ShowDialog() <> DialogResult.OK Then Exit Sub
         strFontType = dlgFont.Font.Name
         ' The size is rounded to a whole point, the same as in the fixed-typeface handlers.
         intSize = dlgFont.Font.Size
@@ -75,7 +75,7 @@ Public Class Form1
         Dim intSize As Int16
         Dim styleFont As FontStyle = Nothing
 
-        dlgFont.ShowDialog()
+        If dlgFont.ShowDialog() <> DialogResult.OK Then Exit Sub
         strFontType = dlgFont.Font.Name
         styleFont = dlgFont.Font.Style
         intSize = dlgFont.Font.Size
@@ -142,7 +142,7 @@ Public Class Form1
     End Sub
 
     Private Sub mnuFontColorCustom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFontColorCustom.Click
-        dlgColor.ShowDialog()
+        If dlgColor.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The dialog has SolidColorOnly set, so the value read here is a solid color.
         lblDemo.ForeColor = dlgColor.Color
 

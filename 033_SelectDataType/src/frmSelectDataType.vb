@@ -142,7 +142,7 @@ Public Class frmSelectDataType
     End Sub
 
     Private Sub lblString_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblString.MouseHover
-        DisplaySpecs("String", "str", "0 to ~2 billion", "1 per character")
+        DisplaySpecs("String", "str", "0 to ~2 billion", "2 per character")
     End Sub
     Private Sub lblString_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblString.MouseLeave
         rtbRange.Clear()

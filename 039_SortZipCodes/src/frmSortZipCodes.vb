@@ -75,12 +75,12 @@ Public Class frmSortZipCodes
 
         fsInput.Close()
 
-        ' The sort buttons start disabled in the designer and are enabled only here, after the
-        ' arrays are filled. Load is then disabled, so the file is read once.
-        btnSortZipAlpha.Enabled = True
-        btnSortZipReverse.Enabled = True
-        btnSortCityAlpha.Enabled = True
-        btnSortCityReverse.Enabled = True
+        ' The sort buttons start disabled in the designer and are enabled only here, once the
+        ' arrays hold a record. Load is then disabled, so the file is read once.
+        btnSortZipAlpha.Enabled = i > 0
+        btnSortZipReverse.Enabled = i > 0
+        btnSortCityAlpha.Enabled = i > 0
+        btnSortCityReverse.Enabled = i > 0
         btnLoad.Enabled = False
 
     End Sub

@@ -12,6 +12,10 @@ Public Class Chap04NewControlsTests
         Assert.Equal({"120", "120"}, {frm.lblAge.Text, frm.txtAge.Text})
         frm.txtAge.Text = "0"
         Assert.Equal(1D, frm.nudAge.Value)
+        frm.txtAge.Text = "12.5"
+        Assert.Equal({"12", "12"}, {frm.lblAge.Text, frm.txtAge.Text})
+        frm.txtAge.Text = "99999"
+        Assert.Equal(120D, frm.nudAge.Value)
         frm.txtAge.Text = "30"
         Assert.Equal(30D, frm.nudAge.Value)
         frm.txtAge.Text = "abc"
@@ -44,6 +48,10 @@ Public Class Chap04NewControlsTests
         Assert.Equal({"Your Title Goes Here|Enter your age."}, Answering(Sub() frm.btnInputBox.PerformClick(), "45"))
         Assert.Equal("45", frm.lblYourAge.Text)
         Answering(Sub() frm.btnInputBoxPrompt.PerformClick(), "OK")
+        Assert.Equal("18", frm.lblYourAge.Text)
+        ' Cancel, or text that is no age, leaves the age as it was.
+        Answering(Sub() frm.btnInputBox.PerformClick(), "Cancel")
+        Answering(Sub() frm.btnInputBoxPrompt.PerformClick(), "abc")
         Assert.Equal("18", frm.lblYourAge.Text)
         frm.Close()
     End Sub

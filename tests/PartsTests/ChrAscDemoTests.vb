@@ -15,7 +15,7 @@ Public Class ChrAscDemoTests
     End Sub
 
     <Fact>
-    Public Sub AscShowsTheCodeOfTheFirstCharacterAndAnEmptyBoxKeepsIt()
+    Public Sub AscShowsTheCodeOfTheFirstCharacterAndAnEmptyBoxClearsIt()
         Dim frm As New ChrAscDemo.frmChrAscDemo
         frm.Show()
         frm.txtAsc.Text = "z"
@@ -27,7 +27,7 @@ Public Class ChrAscDemoTests
         frm.rtbOut.Clear()
         frm.txtAsc.Text = ""
         frm.btnAsc.PerformClick()
-        Assert.Equal("65", frm.lblAsc.Text)
+        Assert.Equal("", frm.lblAsc.Text)
         Assert.StartsWith("Asc(string)", frm.rtbOut.Text)
         frm.Close()
     End Sub

@@ -13,6 +13,8 @@ Public Class FirstEatsDebuggingPracticeTests
         Assert.Equal(0D, frm.nudPlain.Value)
         frm.nudSkim.Value = 3
         Assert.True(frm.chkSkim.Checked)
+        ' Ticking the box keeps the count that ticked it.
+        Assert.Equal(3D, frm.nudSkim.Value)
         frm.nudSkim.Value = 0
         Assert.False(frm.chkSkim.Checked)
         frm.Close()

@@ -79,6 +79,15 @@ Public Class FontsAndColorsTests
         frm.dlgColor.Color = Color.Orange
         Assert.Single(Answering(Sub() frm.mnuFontColorCustom.PerformClick(), "OK"))
         Assert.Equal(Color.Orange.ToArgb(), frm.lblDemo.ForeColor.ToArgb())
+        ' Cancelling a dialog leaves the label as it was.
+        frm.mnuFontSize12.PerformClick()
+        frm.mnuFontColorRed.PerformClick()
+        Assert.Single(Answering(Sub() frm.mnuFontTypeCustom.PerformClick(), "Cancel"))
+        Assert.Single(Answering(Sub() frm.mnuFontSizeCustom.PerformClick(), "Cancel"))
+        Assert.Single(Answering(Sub() frm.mnuFontColorCustom.PerformClick(), "Cancel"))
+        Assert.Equal(12, frm.lblDemo.Font.Size)
+        Assert.Equal(FontStyle.Regular, frm.lblDemo.Font.Style)
+        Assert.Equal(Color.Red, frm.lblDemo.ForeColor)
         frm.Close()
     End Sub
 End Class

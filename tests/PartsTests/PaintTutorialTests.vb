@@ -103,6 +103,16 @@ Public Class PaintTutorialTests
         Drag(frm, 50, 400, 250, 400)
         Assert.Equal(Color.Red.ToArgb(), ScreenColor(frm, 150, 400).ToArgb())
         Assert.Equal(Color.Red.ToArgb(), ScreenColor(frm, 150, 411).ToArgb())
+        ' A shape sets the size from the spin box, and a cancelled font dialog leaves it.
+        frm.nudBrushSize.Value = 4
+        frm.tlsShapesRectangle.PerformClick()
+        Drag(frm, 300, 300, 310, 310)
+        Assert.Single(Answering(Sub() frm.btnFont.PerformClick(), "Cancel"))
+        Settle()
+        frm.tlsShapesLine.PerformClick()
+        Drag(frm, 50, 450, 250, 450)
+        Assert.Equal(Color.Red.ToArgb(), ScreenColor(frm, 150, 450).ToArgb())
+        Assert.NotEqual(Color.Red.ToArgb(), ScreenColor(frm, 150, 458).ToArgb())
         frm.Close()
     End Sub
 End Class

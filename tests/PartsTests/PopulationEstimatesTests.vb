@@ -5,6 +5,9 @@ Public Class PopulationEstimatesTests
     Public Sub EstimatesListsEveryStateOfTheChosenFile()
         Dim frm As New Population_Estimates.Form1
         frm.Show()
+        ' Cancelling the dialog reads no file: only the headings show.
+        Assert.Single(Answering(Sub() frm.btnEstimates.PerformClick(), "Cancel"))
+        Assert.Equal(4, frm.rtbOut.Lines.Length)
         Dim shown As List(Of String) = Answering(Sub() frm.btnEstimates.PerformClick(), IO.Path.GetFullPath("PopEst.dat"))
         Assert.Single(shown)
         Dim lines() As String = frm.rtbOut.Lines

@@ -23,6 +23,9 @@ Public Class SelectDataTypeTests
         Assert.Equal("", frm.rtbRange.Text)
         Raise(frm.lblDecimal, "MouseHover", EventArgs.Empty)
         Assert.StartsWith("Data Type: Decimal", frm.rtbRange.Text)
+        ' A String keeps each character in two bytes (UTF-16).
+        Raise(frm.lblString, "MouseHover", EventArgs.Empty)
+        Assert.EndsWith("Bytes: 2 per character", frm.rtbRange.Text)
         frm.Close()
     End Sub
 

@@ -17,6 +17,18 @@ Public Class SortZipCodesTests
         Assert.True(frm.btnSortZipAlpha.Enabled AndAlso frm.btnSortZipReverse.Enabled AndAlso frm.btnSortCityAlpha.Enabled AndAlso frm.btnSortCityReverse.Enabled)
         Assert.False(frm.btnLoad.Enabled)
         frm.Close()
+        ' An empty file loads no record, so the sorts stay off.
+        Dim data() As Byte = IO.File.ReadAllBytes("ZipCodes.dat")
+        IO.File.WriteAllBytes("ZipCodes.dat", {})
+        frm = New SortZipCodes.frmSortZipCodes
+        frm.Show()
+        Try
+            frm.btnLoad.PerformClick()
+        Finally
+            IO.File.WriteAllBytes("ZipCodes.dat", data)
+        End Try
+        Assert.False(frm.btnSortZipAlpha.Enabled OrElse frm.btnSortZipReverse.Enabled OrElse frm.btnSortCityAlpha.Enabled OrElse frm.btnSortCityReverse.Enabled)
+        frm.Close()
     End Sub
 
     <Fact>

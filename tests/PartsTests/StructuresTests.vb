@@ -5,6 +5,9 @@ Public Class StructuresTests
     Public Sub PayListsEachEmployeesGrossAfterLoad()
         Dim frm As New Structures.frmStructureDemo
         frm.Show()
+        ' Before Load the rows are blank.
+        frm.btnPay.PerformClick()
+        Assert.Equal(New String(" "c, 13) & "  0.0 $0.00     $0.00", frm.rtbOut.Lines(1))
         frm.btnLoad.PerformClick()
         frm.btnPay.PerformClick()
         Dim lines() As String = frm.rtbOut.Lines

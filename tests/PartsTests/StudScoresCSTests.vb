@@ -7,12 +7,20 @@ Public Class StudScoresCSTests
         Dim frm As New StudScoresCS.frmStudTestScores
         frm.Show()
         Assert.False(frm.mnuFileSaveGrades.Enabled)
+        ' Cancelling the open dialog loads nothing and leaves Load on.
+        Assert.Single(Answering(Sub() frm.mnuFileLoadScores.PerformClick(), "Cancel"))
+        Assert.True(frm.mnuFileLoadScores.Enabled)
         ' StudTestScores.dat: 103,85,90,78,92 / 101,70,80,80,60 / 105,95,90,88,100 / 102,70,75,90,85 / 104,60,55,65,50
         Assert.Single(Answering(Sub() frm.mnuFileLoadScores.PerformClick(), Path.GetFullPath("StudTestScores.dat")))
         Assert.False(frm.mnuFileLoadScores.Enabled)
         Assert.True(frm.mnuFileSaveGrades.Enabled)
         Dim grades As String = Path.GetFullPath("StudGrades.dat")
         File.Delete(grades)
+        ' Cancelling the save dialog writes and shows nothing and leaves Save on.
+        Assert.Single(Answering(Sub() frm.mnuFileSaveGrades.PerformClick(), "Cancel"))
+        Assert.False(File.Exists(grades))
+        Assert.Equal("", frm.rtbOut.Text)
+        Assert.True(frm.mnuFileSaveGrades.Enabled)
         Assert.Single(Answering(Sub() frm.mnuFileSaveGrades.PerformClick(), grades))
         Dim lines() As String = frm.rtbOut.Lines
         Assert.Equal({"             Test 1 Results", "", "Total Students: 5", "Mean Score: 76.00", "Median Score: 70", "Mode Score: 70",

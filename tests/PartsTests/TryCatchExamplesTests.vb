@@ -29,6 +29,9 @@ Public Class TryCatchExamplesTests
         frm.txtFTAttempts2.Text = "40000"
         Assert.Equal({Title & "Too Big! Please try smaller numbers."}, Answering(Sub() frm.btnPercent2.PerformClick(), "OK"))
         Assert.Equal("0.0 %", frm.lblFTPercent2.Text)
+        frm.txtFTAttempts2.Text = ""
+        Assert.Equal({Title & "No data. Please enter attempts and made."}, Answering(Sub() frm.btnPercent2.PerformClick(), "OK"))
+        Assert.Equal("0.0 %", frm.lblFTPercent2.Text)
         frm.Close()
     End Sub
 

@@ -12,7 +12,7 @@ Public Class frmMousingAround
 #End Region
 #Region "Event Procedures"
 
-    Private Sub frmLayers_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmMousingAround_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' Nothing drawn through these is kept, so a form repaint clears it until the mouse moves.
         mgrfTop = Me.CreateGraphics()
         mgrfBottom = Me.CreateGraphics()
@@ -24,11 +24,11 @@ Public Class frmMousingAround
         End
     End Sub
 
-    Private Sub frmLayers_MouseMove(ByVal Sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
-        Dim mpenTop As New Pen(Color.Black, 3)
-        Dim mpenBottom As New Pen(Color.Red, 2)
+    Private Sub frmMousingAround_MouseMove(ByVal Sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+        Dim penTop As New Pen(Color.Black, 3)
+        Dim penBottom As New Pen(Color.Red, 2)
         ' Must match the BackColor set in Load, or each erase pass leaves a trail of old lines.
-        Dim mpenErase As New Pen(Color.FromArgb(245, 245, 245), 2)
+        Dim penErase As New Pen(Color.FromArgb(245, 245, 245), 2)
         Dim x As Integer = e.X
         Dim y As Integer = e.Y
         Dim lengthA As Single
@@ -51,15 +51,15 @@ Public Class frmMousingAround
             y = 25
         End If
         'Erase lines
-        mgrfBottom.DrawLine(mpenErase, 100, 125, mxOld, myOld)
-        mgrfBottom.DrawLine(mpenErase, 200, 175, mxOld, myOld)
+        mgrfBottom.DrawLine(penErase, 100, 125, mxOld, myOld)
+        mgrfBottom.DrawLine(penErase, 200, 175, mxOld, myOld)
         'Draw points
-        mgrfTop.DrawRectangle(mpenTop, 25, 25, 400, 400)
+        mgrfTop.DrawRectangle(penTop, 25, 25, 400, 400)
         mgrfBottom.DrawString("A", New Font("Arial", 12), Brushes.Black, 100, 100)
         mgrfBottom.DrawString("B", New Font("Arial", 12), Brushes.Black, 200, 150)
         'Draw lines
-        mgrfBottom.DrawLine(mpenBottom, 100, 125, x, y)
-        mgrfBottom.DrawLine(mpenBottom, 200, 175, x, y)
+        mgrfBottom.DrawLine(penBottom, 100, 125, x, y)
+        mgrfBottom.DrawLine(penBottom, 200, 175, x, y)
         'Calculate length of line A
         differenceX = Math.Abs(x - 100)
         differenceY = Math.Abs(y - 125)

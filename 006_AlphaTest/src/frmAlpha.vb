@@ -26,7 +26,7 @@ Partial Public Class frmAlpha
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAlpha_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         mgrfTop = Me.CreateGraphics()
         mgrfBottom = Me.CreateGraphics()
@@ -72,25 +72,25 @@ Partial Public Class frmAlpha
 
     End Sub
 
-    Private Sub nudAlpha_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudAlphaTop.ValueChanged
+    Private Sub nudAlphaTop_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudAlphaTop.ValueChanged
 
         DrawShapes()
 
     End Sub
 
-    Private Sub nudRed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudRedTop.ValueChanged
+    Private Sub nudRedTop_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudRedTop.ValueChanged
 
         DrawShapes()
 
     End Sub
 
-    Private Sub nudGreen_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudGreenTop.ValueChanged
+    Private Sub nudGreenTop_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudGreenTop.ValueChanged
 
         DrawShapes()
 
     End Sub
 
-    Private Sub nudBlue_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudBlueTop.ValueChanged
+    Private Sub nudBlueTop_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudBlueTop.ValueChanged
 
         DrawShapes()
 

@@ -9,10 +9,10 @@ Public Class frmChrAscDemo
         ByVal e As System.EventArgs) Handles btnChr.Click
 
         ' get the number from the nudChr control
-        Dim intNum As Byte = Convert.ToByte(nudChr.Value)
+        Dim bytNum As Byte = Convert.ToByte(nudChr.Value)
 
         ' display the corresponding char
-        lblChr.Text = Chr(intNum)
+        lblChr.Text = Chr(bytNum)
 
         ' message
         rtbOut.Clear()

@@ -8,7 +8,7 @@ Public Class frmStructureDemo
         Dim strFirst As String
         Dim decPayRate As Decimal
         Dim sngHours As Single
-        Dim decGross As Single
+        Dim sngGross As Single
     End Structure
 
     ' *****************************************
@@ -72,14 +72,14 @@ Public Class frmStructureDemo
         ' ****** Structure Loop *******************
         ' *****************************************
         For intCounter = 0 To 4
-            ' Single times Decimal yields a Single, which is what decGross holds; for example 40
+            ' Single times Decimal yields a Single, which is what sngGross holds; for example 40
             ' hours * 7.5 = 300.
-            Employee(intCounter).decGross = Employee(intCounter).sngHours * Employee(intCounter).decPayRate
+            Employee(intCounter).sngGross = Employee(intCounter).sngHours * Employee(intCounter).decPayRate
             ' Widths 6, 7, 5, 6 and 10 line up under the title only in the monospaced output font;
             ' PadRight and PadLeft never truncate, so longer text pushes later columns right.
             strOutput = If(Employee(intCounter).strFirst, "").PadRight(6) & If(Employee(intCounter).strLast, "").PadRight(7) & _
             Employee(intCounter).sngHours.ToString("n1").PadLeft(5) & Employee(intCounter).decPayRate.ToString("c").PadLeft(6) & _
-            Employee(intCounter).decGross.ToString("c").PadLeft(10)
+            Employee(intCounter).sngGross.ToString("c").PadLeft(10)
             rtbOut.AppendText(strOutput & vbNewLine)
         Next intCounter
     End Sub

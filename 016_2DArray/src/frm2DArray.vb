@@ -77,7 +77,7 @@ Public Class frm2DArray
         Dim sStringIn() As String
         Dim sArrayCourse() As String
         Dim sArrayTime() As String
-        Dim SingleCharacter As Char = ","
+        Dim chrDelimiter As Char = ","
         Dim objInputFile As IO.StreamReader
         objInputFile = IO.File.OpenText("BB.dat")
         rtbOut.Clear()
@@ -89,7 +89,7 @@ Public Class frm2DArray
             ' ReDim Preserve can only grow the last dimension, so the four fees are the first
             ' index (0 to 3) and each file record is a new column.
             ReDim Preserve fee(3, index)
-            sStringIn = objInputFile.ReadLine().Split(SingleCharacter)
+            sStringIn = objInputFile.ReadLine().Split(chrDelimiter)
             sArrayCourse(index) = sStringIn(0)
             sArrayTime(index) = sStringIn(1)
             For iCount = 0 To 3

@@ -63,7 +63,7 @@ Public Class Form1
             rtbOut.AppendText(strOutput & ControlChars.NewLine)
 
             Line = inReading.ReadLine()     ' read the next line 
-            intElement += + 1
+            intElement += 1
 
         Loop
 

@@ -242,7 +242,7 @@ Public Class frmStudTestScores
         Dim lngIndex As Long
         Dim intSum As Integer
         Dim intSumSquare As Integer
-        Dim sngVariance As Double
+        Dim dblStDev As Double
 
         For lngIndex = 0 To bytScores.GetUpperBound(0)
             intSum += bytScores(lngIndex)
@@ -251,9 +251,9 @@ Public Class frmStudTestScores
         ' Population standard deviation, sqrt((sum of squares - sum^2 / n) / n). For
         ' 2,4,4,4,5,5,7,9 the sum is 40 and the sum of squares is 232. So (232 - 1600 / 8) / 8 =
         ' 4, giving 2. The result does not depend on input order.
-        sngVariance = Math.Sqrt((intSumSquare - (intSum * intSum) / _
+        dblStDev = Math.Sqrt((intSumSquare - (intSum * intSum) / _
                        bytScores.Length) / bytScores.Length)
-        Return sngVariance
+        Return dblStDev
     End Function
 
     '-------------------------------------------------------------------

@@ -57,23 +57,23 @@ Public Class frmChap04NewControls
 
         '--- takes the user's age from the txt and puts it in the nud
         '--- and makes sure the age is between 1 and 120
-        Dim bytAge As Int16       'System.Windows.Forms.NumericUpDown.Value
+        Dim shoAge As Int16       'System.Windows.Forms.NumericUpDown.Value
         ' is a Decimal - Int32 won't convert.
 
         If IsNumeric(txtAge.Text) Then
             ' Int16 is wide enough to hold typed values above 120, such as 500, so they can be
             ' clamped instead of being rejected by a Byte. CDbl reads any numeric text, such as
             ' "12.5" (rounded to 12), and a value past Int16's range is held at its edge first.
-            bytAge = Convert.ToInt16(Math.Max(Math.Min(CDbl(txtAge.Text), Int16.MaxValue), Int16.MinValue))
+            shoAge = Convert.ToInt16(Math.Max(Math.Min(CDbl(txtAge.Text), Int16.MaxValue), Int16.MinValue))
 
             ' The nud rejects any value outside its Minimum of 1 and Maximum of 120, so the number
             ' is clamped before it is assigned. For example, "0" becomes 1 and "200" becomes 120.
-            If bytAge < 1 Then bytAge = 1
-            If bytAge > 120 Then bytAge = 120
+            If shoAge < 1 Then shoAge = 1
+            If shoAge > 120 Then shoAge = 120
 
             ' If the value differs from the current one, this raises nudAge_ValueChanged, which
             ' writes the clamped number back to lblAge and txtAge.
-            nudAge.Value = bytAge
+            nudAge.Value = shoAge
 
         Else
             ' Non-numeric text, including an empty box, is replaced by the nud's current value.

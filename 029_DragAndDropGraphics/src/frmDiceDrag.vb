@@ -278,7 +278,7 @@ Public Class frmDiceDrag
 
     '--------------------------------------------------------------------------------------------------------------------------------'
 
-    Private Sub frmDragDice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDiceDrag_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This seeds Rnd from the system timer. Without it, every launch would draw the same
         ' sequence of targets.
         Randomize()

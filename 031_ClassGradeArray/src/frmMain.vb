@@ -8,28 +8,28 @@ Public Class frmMain
     Private mshoNum As Short
 
 
-    Private Sub btnGrade_Click(ByVal sender As System.Object,
+    Private Sub btnStudent_Click(ByVal sender As System.Object,
 ByVal e As System.EventArgs) Handles btnStudent.Click
 
 
         ' The up-downs keep their default 0 to 100 range, so each value fits in a Byte.
-        Dim shoMidterm As Byte
-        Dim shoPaper As Byte
-        Dim shoFinal As Byte
+        Dim bytMidterm As Byte
+        Dim bytPaper As Byte
+        Dim bytFinal As Byte
         Dim strMessage As String
         'calculate a grade
 
 
-        shoMidterm = nudMidterm.Value
-        shoPaper = nudPaper.Value
-        shoFinal = nudFinal.Value
-        mGrades(mshoNum).CalcGrade(shoMidterm, shoPaper, shoFinal)
+        bytMidterm = nudMidterm.Value
+        bytPaper = nudPaper.Value
+        bytFinal = nudFinal.Value
+        mGrades(mshoNum).CalcGrade(bytMidterm, bytPaper, bytFinal)
 
         ' Widths line up under the header columns in the fixed-width output font.
         strMessage = (mshoNum + 1).ToString.PadLeft(4)
-        strMessage &= shoMidterm.ToString("n0").PadLeft(10)
-        strMessage &= shoPaper.ToString("n0").PadLeft(9)
-        strMessage &= shoFinal.ToString("n0").PadLeft(8)
+        strMessage &= bytMidterm.ToString("n0").PadLeft(10)
+        strMessage &= bytPaper.ToString("n0").PadLeft(9)
+        strMessage &= bytFinal.ToString("n0").PadLeft(8)
         strMessage &= mGrades(mshoNum).Percent.ToString.PadLeft(8) & "%"
         strMessage &= mGrades(mshoNum).Grade.PadLeft(6)
 

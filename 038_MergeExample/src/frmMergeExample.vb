@@ -48,7 +48,7 @@ Public Class frmMergeExample
         rtbSecond.Clear()
         rtbSecond.AppendText("Last name   First name  Phone     Prospect    Vehicle" + vbNewLine + vbNewLine)
         Dim record As String
-        Dim alpha() As String
+        Dim beta() As String
         Dim lname As String
         Dim fname As String
         Dim phone As String
@@ -59,12 +59,12 @@ Public Class frmMergeExample
         'loop while not at end of file, read record, split data and store data variable, add new line to rtbSecond
         While file.Peek <> -1
             record = file.ReadLine
-            alpha = record.Split(","c)
-            lname = alpha(0)
-            fname = alpha(1)
-            phone = alpha(2)
-            prospect = alpha(3)
-            vehicle = alpha(4)
+            beta = record.Split(","c)
+            lname = beta(0)
+            fname = beta(1)
+            phone = beta(2)
+            prospect = beta(3)
+            vehicle = beta(4)
 
             'remove commas
             line = lname.PadRight(12) + fname.PadRight(12) + phone.PadRight(10) + prospect.PadRight(12) + vehicle.PadRight(10)

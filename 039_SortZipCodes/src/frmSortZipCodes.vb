@@ -266,7 +266,7 @@ Public Class frmSortZipCodes
     ''' Same bubble sort, but keyed on city name in ascending order. Equal cities are never swapped,
     ''' so they keep the order left by the previous sort.
     ''' </summary>
-    Private Sub btnCity_Click(ByVal sender As System.Object, _
+    Private Sub btnSortCityAlpha_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles btnSortCityAlpha.Click
 
         Dim i As Integer

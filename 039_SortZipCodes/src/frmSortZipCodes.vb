@@ -118,7 +118,7 @@ Public Class frmSortZipCodes
         ' After outer pass i, the last i+1 slots hold their final records. The inner range
         ' therefore shrinks by one each pass, giving n(n-1)/2 comparisons: 5 records take 4+3+2+1
         ' = 10.
-        For i = 0 To CInt(mstrZip.GetUpperBound(0)) - 1
+        For i = 0 To mstrZip.GetUpperBound(0) - 1
             For x = 0 To mstrZip.GetUpperBound(0) - 1 - i
 
                 intTemp = x + 1
@@ -204,7 +204,7 @@ Public Class frmSortZipCodes
         rtbOut.AppendText("Sorting")
         rtbOut.Refresh()
 
-        For i = 0 To CInt(mstrZip.GetUpperBound(0)) - 1
+        For i = 0 To mstrZip.GetUpperBound(0) - 1
             For x = 0 To mstrZip.GetUpperBound(0) - 1 - i
 
                 intTemp = x + 1
@@ -283,7 +283,7 @@ Public Class frmSortZipCodes
         rtbOut.AppendText("Sorting")
         rtbOut.Refresh()
 
-        For i = 0 To CInt(mstrZip.GetUpperBound(0)) - 1
+        For i = 0 To mstrZip.GetUpperBound(0) - 1
             For x = 0 To mstrZip.GetUpperBound(0) - 1 - i
 
                 intTemp = x + 1
@@ -362,7 +362,7 @@ Public Class frmSortZipCodes
         rtbOut.AppendText("Sorting")
         rtbOut.Refresh()
 
-        For i = 0 To CInt(mstrZip.GetUpperBound(0)) - 1
+        For i = 0 To mstrZip.GetUpperBound(0) - 1
             For x = 0 To mstrZip.GetUpperBound(0) - 1 - i
 
                 intTemp = x + 1

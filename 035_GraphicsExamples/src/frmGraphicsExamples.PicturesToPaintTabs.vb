@@ -418,7 +418,7 @@ Partial Public Class frmGraphicsExamples
 
 #Region "Paint Tabpage"
 
-    Private Sub btnPaintOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPaintExit.Click
+    Private Sub btnPaintExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPaintExit.Click
         End
     End Sub
 

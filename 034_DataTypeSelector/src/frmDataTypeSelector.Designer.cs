@@ -1,5 +1,4 @@
 namespace DataTypeSelector {
-    [Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]
     public partial class frmDataTypeSelector : System.Windows.Forms.Form {
         
         //Form overrides dispose to clean up the component list.
@@ -81,6 +80,7 @@ namespace DataTypeSelector {
             this.btnYes.TabIndex = 1;
             this.btnYes.Text = "Yes";
             this.btnYes.UseVisualStyleBackColor = true;
+            this.btnYes.Click += new System.EventHandler(this.btnYes_Click);
             // 
             // btnNo
             // 
@@ -91,6 +91,7 @@ namespace DataTypeSelector {
             this.btnNo.TabIndex = 2;
             this.btnNo.Text = "No";
             this.btnNo.UseVisualStyleBackColor = true;
+            this.btnNo.Click += new System.EventHandler(this.btnNo_Click);
             // 
             // lblNo
             // 
@@ -112,6 +113,7 @@ namespace DataTypeSelector {
             this.btnNYes.Text = "Yes";
             this.btnNYes.UseVisualStyleBackColor = true;
             this.btnNYes.Visible = false;
+            this.btnNYes.Click += new System.EventHandler(this.btnNYes_Click);
             // 
             // btnNNo
             // 
@@ -123,6 +125,7 @@ namespace DataTypeSelector {
             this.btnNNo.Text = "No";
             this.btnNNo.UseVisualStyleBackColor = true;
             this.btnNNo.Visible = false;
+            this.btnNNo.Click += new System.EventHandler(this.btnNNo_Click);
             // 
             // lbl02Yes
             // 
@@ -154,6 +157,7 @@ namespace DataTypeSelector {
             this.btnNNYes.Text = "Yes";
             this.btnNNYes.UseVisualStyleBackColor = true;
             this.btnNNYes.Visible = false;
+            this.btnNNYes.Click += new System.EventHandler(this.btnNNYes_Click);
             // 
             // btnNNNo
             // 
@@ -165,6 +169,7 @@ namespace DataTypeSelector {
             this.btnNNNo.Text = "No";
             this.btnNNNo.UseVisualStyleBackColor = true;
             this.btnNNNo.Visible = false;
+            this.btnNNNo.Click += new System.EventHandler(this.btnNNNo_Click);
             // 
             // lblNNNo
             // 
@@ -185,6 +190,7 @@ namespace DataTypeSelector {
             this.btnExit.TabIndex = 2;
             this.btnExit.Text = "E&xit";
             this.btnExit.UseVisualStyleBackColor = true;
+            this.btnExit.Click += new System.EventHandler(this.btnExit_Click);
             // 
             // btnRestart
             // 
@@ -195,6 +201,7 @@ namespace DataTypeSelector {
             this.btnRestart.TabIndex = 2;
             this.btnRestart.Text = "&Restart";
             this.btnRestart.UseVisualStyleBackColor = true;
+            this.btnRestart.Click += new System.EventHandler(this.btnRestart_Click);
             // 
             // lblYes
             // 
@@ -216,6 +223,7 @@ namespace DataTypeSelector {
             this.btnYYes.Text = "Yes";
             this.btnYYes.UseVisualStyleBackColor = true;
             this.btnYYes.Visible = false;
+            this.btnYYes.Click += new System.EventHandler(this.btnYYes_Click);
             // 
             // btnYNo
             // 
@@ -227,6 +235,7 @@ namespace DataTypeSelector {
             this.btnYNo.Text = "No";
             this.btnYNo.UseVisualStyleBackColor = true;
             this.btnYNo.Visible = false;
+            this.btnYNo.Click += new System.EventHandler(this.btnYNo_Click);
             // 
             // lblYYYes
             // 
@@ -258,6 +267,7 @@ namespace DataTypeSelector {
             this.btnYYYes.Text = "Yes";
             this.btnYYYes.UseVisualStyleBackColor = true;
             this.btnYYYes.Visible = false;
+            this.btnYYYes.Click += new System.EventHandler(this.btnYYYes_Click);
             // 
             // btnYYNo
             // 
@@ -269,6 +279,7 @@ namespace DataTypeSelector {
             this.btnYYNo.Text = "No";
             this.btnYYNo.UseVisualStyleBackColor = true;
             this.btnYYNo.Visible = false;
+            this.btnYYNo.Click += new System.EventHandler(this.btnYYNo_Click);
             // 
             // lblYYYYes
             // 
@@ -290,6 +301,7 @@ namespace DataTypeSelector {
             this.btnYYNYes.Text = "Yes";
             this.btnYYNYes.UseVisualStyleBackColor = true;
             this.btnYYNYes.Visible = false;
+            this.btnYYNYes.Click += new System.EventHandler(this.btnYYNYes_Click);
             // 
             // btnYYNNo
             // 
@@ -301,6 +313,7 @@ namespace DataTypeSelector {
             this.btnYYNNo.Text = "No";
             this.btnYYNNo.UseVisualStyleBackColor = true;
             this.btnYYNNo.Visible = false;
+            this.btnYYNNo.Click += new System.EventHandler(this.btnYYNNo_Click);
             // 
             // lblNYes
             // 
@@ -352,6 +365,7 @@ namespace DataTypeSelector {
             this.btnYYNYNo.Text = "No";
             this.btnYYNYNo.UseVisualStyleBackColor = true;
             this.btnYYNYNo.Visible = false;
+            this.btnYYNYNo.Click += new System.EventHandler(this.btnYYNYNo_Click);
             // 
             // btnYYNYYes
             // 
@@ -363,6 +377,7 @@ namespace DataTypeSelector {
             this.btnYYNYYes.Text = "Yes";
             this.btnYYNYYes.UseVisualStyleBackColor = true;
             this.btnYYNYYes.Visible = false;
+            this.btnYYNYYes.Click += new System.EventHandler(this.btnYYNYYes_Click);
             // 
             // lblYYNYYes
             // 
@@ -404,6 +419,7 @@ namespace DataTypeSelector {
             this.btnYYNNYes.Text = "Yes";
             this.btnYYNNYes.UseVisualStyleBackColor = true;
             this.btnYYNNYes.Visible = false;
+            this.btnYYNNYes.Click += new System.EventHandler(this.btnYYNNYes_Click);
             // 
             // btnYYNNNo
             // 
@@ -415,6 +431,7 @@ namespace DataTypeSelector {
             this.btnYYNNNo.Text = "No";
             this.btnYYNNNo.UseVisualStyleBackColor = true;
             this.btnYYNNNo.Visible = false;
+            this.btnYYNNNo.Click += new System.EventHandler(this.btnYYNNNo_Click);
             // 
             // lblYYNNNo
             // 
@@ -436,6 +453,7 @@ namespace DataTypeSelector {
             this.btnByte.Text = "<= 255";
             this.btnByte.UseVisualStyleBackColor = true;
             this.btnByte.Visible = false;
+            this.btnByte.Click += new System.EventHandler(this.btnByte_Click);
             // 
             // btnShort
             // 
@@ -447,6 +465,7 @@ namespace DataTypeSelector {
             this.btnShort.Text = "<=32767";
             this.btnShort.UseVisualStyleBackColor = true;
             this.btnShort.Visible = false;
+            this.btnShort.Click += new System.EventHandler(this.btnShort_Click);
             // 
             // btnLongInteger
             // 
@@ -458,6 +477,7 @@ namespace DataTypeSelector {
             this.btnLongInteger.Text = ">=32768";
             this.btnLongInteger.UseVisualStyleBackColor = true;
             this.btnLongInteger.Visible = false;
+            this.btnLongInteger.Click += new System.EventHandler(this.btnLongInteger_Click);
             // 
             // lblUseByte
             // 
@@ -565,384 +585,48 @@ namespace DataTypeSelector {
             this.ResumeLayout(false);
 
         }
-        internal virtual System.Windows.Forms.Label lblStart { get; set; }
-        internal virtual System.Windows.Forms.Button btnYes {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYes; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYes != null) {
-                    _btnYes.Click -= btnYes_Click;
-                }
-                _btnYes = value;
-                if (_btnYes != null) {
-                    _btnYes.Click += btnYes_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYes;
-
-        internal virtual System.Windows.Forms.Button btnNo {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnNo; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnNo != null) {
-                    _btnNo.Click -= btnNo_Click;
-                }
-                _btnNo = value;
-                if (_btnNo != null) {
-                    _btnNo.Click += btnNo_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnNo;
-
-        internal virtual System.Windows.Forms.Label lblNo { get; set; }
-        internal virtual System.Windows.Forms.Button btnNYes {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnNYes; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnNYes != null) {
-                    _btnNYes.Click -= btnNYes_Click;
-                }
-                _btnNYes = value;
-                if (_btnNYes != null) {
-                    _btnNYes.Click += btnNYes_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnNYes;
-
-        internal virtual System.Windows.Forms.Button btnNNo {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnNNo; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnNNo != null) {
-                    _btnNNo.Click -= btnNNo_Click;
-                }
-                _btnNNo = value;
-                if (_btnNNo != null) {
-                    _btnNNo.Click += btnNNo_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnNNo;
-
-        internal virtual System.Windows.Forms.Label lbl02Yes { get; set; }
-        internal virtual System.Windows.Forms.Label lblNNo { get; set; }
-        internal virtual System.Windows.Forms.Button btnNNYes {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnNNYes; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnNNYes != null) {
-                    _btnNNYes.Click -= btnNNYes_Click;
-                }
-                _btnNNYes = value;
-                if (_btnNNYes != null) {
-                    _btnNNYes.Click += btnNNYes_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnNNYes;
-
-        internal virtual System.Windows.Forms.Button btnNNNo {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnNNNo; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnNNNo != null) {
-                    _btnNNNo.Click -= btnNNNo_Click;
-                }
-                _btnNNNo = value;
-                if (_btnNNNo != null) {
-                    _btnNNNo.Click += btnNNNo_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnNNNo;
-
-        internal virtual System.Windows.Forms.Label lblNNNo { get; set; }
-        internal virtual System.Windows.Forms.Button btnExit {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnExit; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnExit != null) {
-                    _btnExit.Click -= btnExit_Click;
-                }
-                _btnExit = value;
-                if (_btnExit != null) {
-                    _btnExit.Click += btnExit_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnExit;
-
-        internal virtual System.Windows.Forms.Button btnRestart {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnRestart; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnRestart != null) {
-                    _btnRestart.Click -= btnRestart_Click;
-                }
-                _btnRestart = value;
-                if (_btnRestart != null) {
-                    _btnRestart.Click += btnRestart_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnRestart;
-
-        internal virtual System.Windows.Forms.Label lblYes { get; set; }
-        internal virtual System.Windows.Forms.Button btnYYes {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYYes; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYYes != null) {
-                    _btnYYes.Click -= btnYYes_Click;
-                }
-                _btnYYes = value;
-                if (_btnYYes != null) {
-                    _btnYYes.Click += btnYYes_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYYes;
-
-        internal virtual System.Windows.Forms.Button btnYNo {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYNo; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYNo != null) {
-                    _btnYNo.Click -= btnYNo_Click;
-                }
-                _btnYNo = value;
-                if (_btnYNo != null) {
-                    _btnYNo.Click += btnYNo_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYNo;
-
-        internal virtual System.Windows.Forms.Label lblYYYes { get; set; }
-        internal virtual System.Windows.Forms.Label lblYYNo { get; set; }
-        internal virtual System.Windows.Forms.Button btnYYYes {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYYYes; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYYYes != null) {
-                    _btnYYYes.Click -= btnYYYes_Click;
-                }
-                _btnYYYes = value;
-                if (_btnYYYes != null) {
-                    _btnYYYes.Click += btnYYYes_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYYYes;
-
-        internal virtual System.Windows.Forms.Button btnYYNo {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYYNo; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYYNo != null) {
-                    _btnYYNo.Click -= btnYYNo_Click;
-                }
-                _btnYYNo = value;
-                if (_btnYYNo != null) {
-                    _btnYYNo.Click += btnYYNo_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYYNo;
-
-        internal virtual System.Windows.Forms.Label lblYYYYes { get; set; }
-        internal virtual System.Windows.Forms.Button btnYYNYes {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYYNYes; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYYNYes != null) {
-                    _btnYYNYes.Click -= btnYYNYes_Click;
-                }
-                _btnYYNYes = value;
-                if (_btnYYNYes != null) {
-                    _btnYYNYes.Click += btnYYNYes_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYYNYes;
-
-        internal virtual System.Windows.Forms.Button btnYYNNo {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYYNNo; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYYNNo != null) {
-                    _btnYYNNo.Click -= btnYYNNo_Click;
-                }
-                _btnYYNNo = value;
-                if (_btnYYNNo != null) {
-                    _btnYYNNo.Click += btnYYNNo_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYYNNo;
-
-        internal virtual System.Windows.Forms.Label lblNYes { get; set; }
-        internal virtual System.Windows.Forms.Label lblNNYes { get; set; }
-        internal virtual System.Windows.Forms.Label lblYYNNYes { get; set; }
-        internal virtual System.Windows.Forms.Label lblYYNYes { get; set; }
-        internal virtual System.Windows.Forms.Button btnYYNYNo {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYYNYNo; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYYNYNo != null) {
-                    _btnYYNYNo.Click -= btnYYNYNo_Click;
-                }
-                _btnYYNYNo = value;
-                if (_btnYYNYNo != null) {
-                    _btnYYNYNo.Click += btnYYNYNo_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYYNYNo;
-
-        internal virtual System.Windows.Forms.Button btnYYNYYes {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYYNYYes; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYYNYYes != null) {
-                    _btnYYNYYes.Click -= btnYYNYYes_Click;
-                }
-                _btnYYNYYes = value;
-                if (_btnYYNYYes != null) {
-                    _btnYYNYYes.Click += btnYYNYYes_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYYNYYes;
-
-        internal virtual System.Windows.Forms.Label lblYYNYYes { get; set; }
-        internal virtual System.Windows.Forms.Label lblYYNYNo { get; set; }
-        internal virtual System.Windows.Forms.Label lblYYNNo { get; set; }
-        internal virtual System.Windows.Forms.Button btnYYNNYes {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYYNNYes; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYYNNYes != null) {
-                    _btnYYNNYes.Click -= btnYYNNYes_Click;
-                }
-                _btnYYNNYes = value;
-                if (_btnYYNNYes != null) {
-                    _btnYYNNYes.Click += btnYYNNYes_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYYNNYes;
-
-        internal virtual System.Windows.Forms.Button btnYYNNNo {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnYYNNNo; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnYYNNNo != null) {
-                    _btnYYNNNo.Click -= btnYYNNNo_Click;
-                }
-                _btnYYNNNo = value;
-                if (_btnYYNNNo != null) {
-                    _btnYYNNNo.Click += btnYYNNNo_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnYYNNNo;
-
-        internal virtual System.Windows.Forms.Label lblYYNNNo { get; set; }
-        internal virtual System.Windows.Forms.Button btnByte {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnByte; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnByte != null) {
-                    _btnByte.Click -= btnByte_Click;
-                }
-                _btnByte = value;
-                if (_btnByte != null) {
-                    _btnByte.Click += btnByte_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnByte;
-
-        internal virtual System.Windows.Forms.Button btnShort {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnShort; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnShort != null) {
-                    _btnShort.Click -= btnShort_Click;
-                }
-                _btnShort = value;
-                if (_btnShort != null) {
-                    _btnShort.Click += btnShort_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnShort;
-
-        internal virtual System.Windows.Forms.Button btnLongInteger {
-            [System.Diagnostics.DebuggerNonUserCode()]
-            get { return _btnLongInteger; }
-            [System.Diagnostics.DebuggerNonUserCode()]
-            [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
-            set {
-                if (_btnLongInteger != null) {
-                    _btnLongInteger.Click -= btnLongInteger_Click;
-                }
-                _btnLongInteger = value;
-                if (_btnLongInteger != null) {
-                    _btnLongInteger.Click += btnLongInteger_Click;
-                }
-            }
-        }
-        private System.Windows.Forms.Button _btnLongInteger;
-
-        internal virtual System.Windows.Forms.Label lblUseByte { get; set; }
-        internal virtual System.Windows.Forms.Label lblUseShort { get; set; }
-        internal virtual System.Windows.Forms.Label lblUseLongInteger { get; set; }
-        internal virtual System.Windows.Forms.Label Label1 { get; set; }
-        internal virtual System.Windows.Forms.Label lblYNo { get; set; }
+        internal System.Windows.Forms.Label lblStart;
+        internal System.Windows.Forms.Button btnYes;
+        internal System.Windows.Forms.Button btnNo;
+        internal System.Windows.Forms.Label lblNo;
+        internal System.Windows.Forms.Button btnNYes;
+        internal System.Windows.Forms.Button btnNNo;
+        internal System.Windows.Forms.Label lbl02Yes;
+        internal System.Windows.Forms.Label lblNNo;
+        internal System.Windows.Forms.Button btnNNYes;
+        internal System.Windows.Forms.Button btnNNNo;
+        internal System.Windows.Forms.Label lblNNNo;
+        internal System.Windows.Forms.Button btnExit;
+        internal System.Windows.Forms.Button btnRestart;
+        internal System.Windows.Forms.Label lblYes;
+        internal System.Windows.Forms.Button btnYYes;
+        internal System.Windows.Forms.Button btnYNo;
+        internal System.Windows.Forms.Label lblYYYes;
+        internal System.Windows.Forms.Label lblYYNo;
+        internal System.Windows.Forms.Button btnYYYes;
+        internal System.Windows.Forms.Button btnYYNo;
+        internal System.Windows.Forms.Label lblYYYYes;
+        internal System.Windows.Forms.Button btnYYNYes;
+        internal System.Windows.Forms.Button btnYYNNo;
+        internal System.Windows.Forms.Label lblNYes;
+        internal System.Windows.Forms.Label lblNNYes;
+        internal System.Windows.Forms.Label lblYYNNYes;
+        internal System.Windows.Forms.Label lblYYNYes;
+        internal System.Windows.Forms.Button btnYYNYNo;
+        internal System.Windows.Forms.Button btnYYNYYes;
+        internal System.Windows.Forms.Label lblYYNYYes;
+        internal System.Windows.Forms.Label lblYYNYNo;
+        internal System.Windows.Forms.Label lblYYNNo;
+        internal System.Windows.Forms.Button btnYYNNYes;
+        internal System.Windows.Forms.Button btnYYNNNo;
+        internal System.Windows.Forms.Label lblYYNNNo;
+        internal System.Windows.Forms.Button btnByte;
+        internal System.Windows.Forms.Button btnShort;
+        internal System.Windows.Forms.Button btnLongInteger;
+        internal System.Windows.Forms.Label lblUseByte;
+        internal System.Windows.Forms.Label lblUseShort;
+        internal System.Windows.Forms.Label lblUseLongInteger;
+        internal System.Windows.Forms.Label Label1;
+        internal System.Windows.Forms.Label lblYNo;
     }
 }

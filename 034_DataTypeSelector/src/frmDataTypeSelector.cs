@@ -127,11 +127,9 @@ namespace DataTypeSelector {
             btnNo.Visible = false;
             btnYes.Enabled = false;
         }
-        [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.NoInlining | System.Runtime.CompilerServices.MethodImplOptions.NoOptimization)]
         private void btnExit_Click(object sender, EventArgs e) {
-            // This ends the whole application through the Visual Basic runtime, not just this
-            // form.
-            Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
+            // This ends the whole application at once, not just this form.
+            Environment.Exit(0);
         }
         private void btnNYes_Click(object sender, EventArgs e) {
             lblNYes.Visible = true;
